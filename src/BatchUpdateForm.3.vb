@@ -1,0 +1,108 @@
+Imports System.Data.SQLite
+
+Partial Public Class BatchUpdateForm
+
+    Public Sub PasteClipboardCells(sender As Object, e As KeyEventArgs)
+        Try
+            If e.Control AndAlso e.KeyCode = Keys.V Then
+                Dim i As String = Clipboard.GetText()
+                If Not String.IsNullOrEmpty(i) Then
+                    Dim rows As String() = i.Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
+                    ' Same rules as the DataEntryForm paste: blank lines are dropped, lines past
+                    ' the last row are skipped, and only each line's first field is written.
+                    Dim currentRow As Integer = GetMainGrid.CurrentCell.RowIndex
+                    Dim currentCol As Integer = GetMainGrid.CurrentCell.ColumnIndex
+                    For i2 As Integer = 0 To rows.Length - 1
+                        Dim cells As String() = rows(i2).Split(New Char() {vbTab})
+                        If (currentRow + i2) < GetMainGrid.RowCount And currentCol < GetMainGrid.ColumnCount Then
+                            GetMainGrid.Rows(currentRow + i2).Cells(currentCol).Value = cells(0)
+                        End If
+                    Next i2
+                End If
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            ErrorLogger.LogException(ex)
+            Exit Sub
+        End Try
+    End Sub
+
+    Public Sub ExportToExcel()
+        Try
+            Dim tname As String = AppHost.MainApp.get产品名称.SelectedItem.ToString
+            Dim f固定前缀 As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172280973)
+            Dim i As New System.IO.FileInfo(f固定前缀 & ResourceStrings.GetString(1172278234) & GetTitleLabel.Text & Now.ToString(ResourceStrings.GetString(1172281058)) & ResourceStrings.GetString(1172281036))
+            If Not IO.Directory.Exists(f固定前缀) Then
+                MsgBox(ResourceStrings.GetString(1172281048) & f固定前缀)
+                Exit Sub
+            End If
+            ' An earlier export with the same name is replaced.
+            If i.Exists Then i.Delete()
+            Dim t As New OfficeOpenXml.ExcelPackage(i)
+            t.Workbook.Worksheets.Add(ResourceStrings.GetString(1172280609))
+            Dim ss2 = RecordGrid.ExportGridToArray(GetMainGrid, True)
+            ' UBound + 1 turns the zero-based bounds into a row and column count.
+            t.Workbook.Worksheets(1).Cells(1, 1, UBound(ss2, 1) + 1, UBound(ss2, 2) + 1).Value = ss2
+            t.Workbook.Worksheets(1).Cells.AutoFitColumns()
+            t.Save()
+            MsgBox(ResourceStrings.GetString(1172280638) & i.FullName)
+            t.Dispose()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            ErrorLogger.LogException(ex)
+        End Try
+    End Sub
+
+    Public Sub LoadTableFromDatabase()
+        Try
+            Dim tname As String = AppHost.MainApp.get产品名称.SelectedItem.ToString
+            Dim sqlF0_db As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172278054)
+            Dim conString As String = sqlF0_db & ResourceStrings.GetString(1172278027) & tname & ResourceStrings.GetString(1172278032)
+            Dim sqlString As String = ResourceStrings.GetString(1172278141) & conString & ResourceStrings.GetString(1172278080)
+            _dataAdapter = New SQLiteDataAdapter(ResourceStrings.GetString(1172280577), sqlString)
+            ' Creating the builder attaches generated insert, update and delete commands to
+            ' _dataAdapter, which RunFullUpdate needs for its Update call.
+            Dim builder As New SQLiteCommandBuilder(_dataAdapter)
+            Dim dataTable As New DataTable
+            _dataAdapter.Fill(dataTable)
+            GetMainGrid.DataSource = dataTable
+            dataTable.Dispose()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            ErrorLogger.LogException(ex)
+        End Try
+    End Sub
+
+    Private Sub RunFullUpdate(sender As Object, e As EventArgs)
+        Try
+            Dim r As MsgBoxResult = MsgBox(ResourceStrings.GetString(1172285968), MsgBoxStyle.OkCancel)
+            ' Cancel only hides ListBox2; nothing is written.
+            If r = MsgBoxResult.Cancel Then
+                ListBox2.Visible = False : Exit Sub
+            End If
+            Dim timer As New Stopwatch : timer.Start()
+            ' These steps all run before the Update; an exception in any of them jumps to the
+            ' Catch and the grid's changes are not saved.
+            RecordGrid.ExecuteSchemaCommand()
+            SaveSelectedItem()
+            RecordGrid.RecalculateBalances()
+            检测() : 检测空行检测() : 检测总数刷新() : 检测日期() : 检测附加项() : 检测收尾()
+
+            Dim t As DataTable = GetMainGrid.DataSource
+            ' _dataAdapter is the adapter created in LoadTableFromDatabase, so this table must be
+            ' the one it filled for rows to match.
+            _dataAdapter.Update(t)
+            ListBox2.Visible = False
+
+            Dim t2 As TimeSpan = timer.Elapsed
+            ' Minutes and Seconds are components, not totals: a 75.3 second run shows 1 minute, 15
+            ' seconds and 300 milliseconds.
+            Dim b2 As String = String.Format(ResourceStrings.GetString(1172286041), t2.Minutes, t2.Seconds, t2.Milliseconds.ToString(ResourceStrings.GetString(1172286136)))
+            MsgBox(ResourceStrings.GetString(1172286130) & b2 & ResourceStrings.GetString(1172286187))
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            ErrorLogger.LogException(ex)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,17 @@
+Option Explicit On
+Option Strict On
+
+Partial Public NotInheritable Class ErrorLogger
+    ''' <summary>
+    ''' 写日志文件
+    ''' </summary>
+    ''' <param name="ex">异常的Exception对象</param>
+    ''' <remarks></remarks>
+    <System.Diagnostics.Conditional("FAST_LOG")> _
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Public Shared Sub LogException(ByVal ex As Exception)
+        ' Calls compile in only where the calling file defines FAST_LOG, as both form files do.
+        LogException(ex.ToString(), New Object() {})
+    End Sub
+
+End Class
