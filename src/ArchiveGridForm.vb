@@ -35,7 +35,7 @@ Partial Public NotInheritable Class ArchiveGridForm
 
     Public Sub ExportArchiveToExcel()
         Try
-            Dim MdBase As String = AppHost.MainApp.GetMdBase.ComboBox1.SelectedItem.ToString
+            Dim MdBase As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim ExcelFloder As String = ResourceStrings.GetString(1172278060) & MdBase & "\导出\"
 
             ' The file name is the search text plus a timestamp. A repeated export with the same
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class ArchiveGridForm
 #Region "---导入---"
     Public Sub LoadArchiveData()
         Try
-            Dim MdBase As String = AppHost.MainApp.GetMdBase.ComboBox1.SelectedItem.ToString
+            Dim MdBase As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim BaseFloderConnectionString As String = ResourceStrings.GetString(1172278060) & MdBase & ResourceStrings.GetString(1172278054)
 
             Dim tblConstr As String = BaseFloderConnectionString & ResourceStrings.GetString(1172278027) & MdBase & ResourceStrings.GetString(1172278032)
@@ -150,7 +150,7 @@ Partial Public NotInheritable Class ArchiveGridForm
             ' Dates are filled in before the check, so the picker's date is included in the
             ' comparison below.
             RecordGrid.FillEmptyCellsWithDate(G_Other, "dCreateTime", DateTimePicker1.Value)
-            RecordGrid.FillEmptyCellsWithText(G_Other, ResourceStrings.GetString(1172287068), AppHost.MainApp.GetMdBase.txt_MtlName.Text)
+            RecordGrid.FillEmptyCellsWithText(G_Other, ResourceStrings.GetString(1172287068), AppHost.MainApp.GetUserListForm().NameTextBox.Text)
 
             Dim CMaterial As DateTime = CType(RecordGrid.GetLatestDate(), DateTime)
 
@@ -196,7 +196,7 @@ Partial Public NotInheritable Class ArchiveGridForm
     ''' </summary>
     Private Sub Cmd_GAddOne_Click(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            Dim MdBase As String = AppHost.MainApp.GetMdBase.ComboBox1.SelectedItem.ToString
+            Dim MdBase As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim BaseFloderConnectionString As String = ResourceStrings.GetString(1172278060) & MdBase & ResourceStrings.GetString(1172278054)
             Dim tblConstr As String = BaseFloderConnectionString & ResourceStrings.GetString(1172278027) & MdBase & ResourceStrings.GetString(1172278032)
 

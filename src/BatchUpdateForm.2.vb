@@ -9,7 +9,7 @@ Partial Public NotInheritable Class BatchUpdateForm
     Public Sub SaveSelectedItem()
 
         ' A supplier must be selected in the main form, or this line throws.
-        Dim 对象 As String = AppHost.MainApp.GetMainForm().GetSupplierBox().SelectedItem.ToString
+        Dim 对象 As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
         Dim 文件名 As String = ResourceStrings.GetString(1172278060) & 对象 & ResourceStrings.GetString(1172278054)
         Dim 路径 As String = 文件名 & ResourceStrings.GetString(1172278027) & 对象 & ResourceStrings.GetString(1172278032)
         ' Each supplier has its own database file, whose path is built from the supplier name.
@@ -43,7 +43,7 @@ Partial Public NotInheritable Class BatchUpdateForm
     End Sub
     '显示日期控件
     Private Sub OnMouseShowPanel(sender As Object, e As MouseEventArgs)
-        GetDatePanel().Visible = True
+        GetFooterLabel().Visible = True
     End Sub
     '导出
     Private Sub OnReloadClicked(sender As Object, e As EventArgs)
@@ -55,7 +55,7 @@ Partial Public NotInheritable Class BatchUpdateForm
         ' Layout is held until all the column changes are made.
         SuspendLayout()
 
-        FormStyler.Initialize(Me)
+        FormStyler.CenterToScreen(Me)
 
         WindowState = FormWindowState.Maximized
 
@@ -86,7 +86,7 @@ Partial Public NotInheritable Class BatchUpdateForm
     End Sub
     '刷新数据
     Private Sub OnAboutClicked(sender As Object, e As EventArgs)
-        Call RefreshData()
+        Call LoadTableFromDatabase()
         MsgBox(ResourceStrings.GetString(1172285719))
     End Sub
 End Class

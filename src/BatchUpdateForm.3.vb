@@ -29,7 +29,7 @@ Partial Public Class BatchUpdateForm
 
     Public Sub ExportToExcel()
         Try
-            Dim tname As String = AppHost.MainApp.get产品名称.SelectedItem.ToString
+            Dim tname As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim f固定前缀 As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172280973)
             Dim i As New System.IO.FileInfo(f固定前缀 & ResourceStrings.GetString(1172278234) & GetTitleLabel.Text & Now.ToString(ResourceStrings.GetString(1172281058)) & ResourceStrings.GetString(1172281036))
             If Not IO.Directory.Exists(f固定前缀) Then
@@ -55,7 +55,7 @@ Partial Public Class BatchUpdateForm
 
     Public Sub LoadTableFromDatabase()
         Try
-            Dim tname As String = AppHost.MainApp.get产品名称.SelectedItem.ToString
+            Dim tname As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim sqlF0_db As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172278054)
             Dim conString As String = sqlF0_db & ResourceStrings.GetString(1172278027) & tname & ResourceStrings.GetString(1172278032)
             Dim sqlString As String = ResourceStrings.GetString(1172278141) & conString & ResourceStrings.GetString(1172278080)
@@ -76,9 +76,9 @@ Partial Public Class BatchUpdateForm
     Private Sub RunFullUpdate(sender As Object, e As EventArgs)
         Try
             Dim r As MsgBoxResult = MsgBox(ResourceStrings.GetString(1172285968), MsgBoxStyle.OkCancel)
-            ' Cancel only hides ListBox2; nothing is written.
+            ' Cancel only hides the footer label; nothing is written.
             If r = MsgBoxResult.Cancel Then
-                ListBox2.Visible = False : Exit Sub
+                GetFooterLabel().Visible = False : Exit Sub
             End If
             Dim timer As New Stopwatch : timer.Start()
             ' These steps all run before the Update; an exception in any of them jumps to the
@@ -86,13 +86,13 @@ Partial Public Class BatchUpdateForm
             RecordGrid.ExecuteSchemaCommand()
             SaveSelectedItem()
             RecordGrid.RecalculateBalances()
-            检测() : 检测空行检测() : 检测总数刷新() : 检测日期() : 检测附加项() : 检测收尾()
+            ResetMarkColumn() : RecordGrid.RemoveEmptyRows(GetMainGrid.DataSource) : CalculateDifferences() : SetEntryDates() : SaveRecords() : ClearInputs()
 
             Dim t As DataTable = GetMainGrid.DataSource
             ' _dataAdapter is the adapter created in LoadTableFromDatabase, so this table must be
             ' the one it filled for rows to match.
             _dataAdapter.Update(t)
-            ListBox2.Visible = False
+            GetFooterLabel().Visible = False
 
             Dim t2 As TimeSpan = timer.Elapsed
             ' Minutes and Seconds are components, not totals: a 75.3 second run shows 1 minute, 15

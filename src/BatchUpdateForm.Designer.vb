@@ -5,7 +5,12 @@ Partial Public NotInheritable Class BatchUpdateForm
     Inherits System.Windows.Forms.Form
 
     Public Sub New()
-        InitializeComponent()
+        InitializeComponent2()
+        AddHandler GetPrimaryButton().Click, AddressOf OnAboutClicked
+        AddHandler GetSecondaryButton().Click, AddressOf OnReloadClicked
+        AddHandler GetActionButton().MouseDown, AddressOf OnMouseShowPanel
+        AddHandler GetFooterLabel().Click, AddressOf RunFullUpdate
+        AddHandler GetMainGrid().KeyDown, AddressOf PasteClipboardCells
     End Sub
 
     'Form 重写 Dispose，以清理组件列表。

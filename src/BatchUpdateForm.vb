@@ -54,8 +54,8 @@ Partial Public NotInheritable Class BatchUpdateForm
     Friend WithEvents _noDataLabel As Label
 
     Private Sub HandleFormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        _dataAdapter.Dispose()
-        AppHost.MainApp.arz().Show()
+        _dataAdapter?.Dispose()
+        AppHost.MainApp.GetMainForm().Show()
     End Sub
 
     Public Sub SetEntryDates()
@@ -97,7 +97,7 @@ Partial Public NotInheritable Class BatchUpdateForm
         Dim adapter As SQLiteDataAdapter
         ' A database must be selected in the other form, because its name is used for both the
         ' folder and the file name.
-        Dim databaseName As String = AppHost.MainApp.asq().__nac635a045490481bc89d28c2().SelectedItem.ToString()
+        Dim databaseName As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString()
         Dim folderPath As String = ResourceStrings.qh(1172278060) & databaseName & ResourceStrings.qh(1172278054)
         Dim filePath As String = folderPath & ResourceStrings.qh(1172278027) & databaseName & ResourceStrings.qh(1172278032)
         Dim connectionString As String = ResourceStrings.qh(1172278141) & filePath & ResourceStrings.qh(1172278080)

@@ -32,7 +32,7 @@ Partial Public Class DataEntryForm
 
     Public Sub ExportToExcel()
         Try
-            Dim tname As String = AppHost.MainApp.get产品名称.SelectedItem.ToString
+            Dim tname As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim f固定前缀 As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172280973)
             Dim i As New System.IO.FileInfo(f固定前缀 & ResourceStrings.GetString(1172278234) & TextBox27.Text & Now.ToString(ResourceStrings.GetString(1172278226)) & ResourceStrings.GetString(1172281036))
             If Not IO.Directory.Exists(f固定前缀) Then
@@ -60,7 +60,7 @@ Partial Public Class DataEntryForm
 
     Public Sub LoadTableFromDatabase()
         Try
-            Dim tname As String = AppHost.MainApp.get产品名称.SelectedItem.ToString
+            Dim tname As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim sqlF0_db As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172278054)
             Dim conString As String = sqlF0_db & ResourceStrings.GetString(1172278027) & tname & ResourceStrings.GetString(1172278032)
             Dim sqlString As String = ResourceStrings.GetString(1172278141) & conString & ResourceStrings.GetString(1172278080)
@@ -117,7 +117,7 @@ Partial Public Class DataEntryForm
             ' Empty date and name cells are filled before the date check below, so the
             ' DateTimePicker value filled in here takes part in that check.
             RecordGrid.FillEmptyCellsWithDate(DataGridView1, ResourceStrings.GetString(1172280321), DateTimePicker1.Value)
-            RecordGrid.FillEmptyCellsWithText(DataGridView1, ResourceStrings.GetString(1172287068), AppHost.MainApp.get产品名称文本.Text)
+            RecordGrid.FillEmptyCellsWithText(DataGridView1, ResourceStrings.GetString(1172287068), AppHost.MainApp.GetUserListForm().NameTextBox.Text)
             Dim d As Date = RecordGrid.GetLatestDate
             If RecordGrid.HasRowsBefore(DataGridView1, d) Then MsgBox(ResourceStrings.GetString(1172283824)) : Exit Sub
             For Each row As DataGridViewRow In DataGridView1.Rows
@@ -155,7 +155,7 @@ Partial Public Class DataEntryForm
 
     Private Sub 补充新行(sender As Object, e As EventArgs)
         Try
-            Dim tname As String = AppHost.MainApp.get产品名称.SelectedItem.ToString
+            Dim tname As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim sqlF0_db As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172278054)
             Dim conString As String = sqlF0_db & ResourceStrings.GetString(1172278027) & tname & ResourceStrings.GetString(1172278032)
             Dim sqlString As String = ResourceStrings.GetString(1172278141) & conString & ResourceStrings.GetString(1172278080)

@@ -14,4 +14,12 @@ Partial Public NotInheritable Class ErrorLogger
         LogException(ex.ToString(), New Object() {})
     End Sub
 
+    ''' <summary>
+    ''' Appends the formatted text, with the time, to error.log beside the program.
+    ''' </summary>
+    Public Shared Sub LogException(ByVal format As String, ByVal args As Object())
+        Dim text As String = If(args.Length = 0, format, String.Format(format, args))
+        IO.File.AppendAllText(IO.Path.Combine(Application.StartupPath, "error.log"), Now.ToString("yyyy-MM-dd HH:mm:ss") & " " & text & Environment.NewLine)
+    End Sub
+
 End Class

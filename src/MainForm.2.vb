@@ -5,7 +5,7 @@ Partial Public Class MainForm
     ''' </summary>
     Public Sub LoadTableFromDatabase()
         Try
-            Dim databaseName = AppHost.MainApp.HomeForm.DatabaseComboBox.SelectedItem.ToString
+            Dim databaseName = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim folder = ResourceStrings.GetString(1172278060) & databaseName & ResourceStrings.GetString(1172278054)
             Dim databasePath = folder & ResourceStrings.GetString(1172278027) & databaseName & ResourceStrings.GetString(1172278032)
             Dim connectionString = ResourceStrings.GetString(1172278141) & databasePath & ResourceStrings.GetString(1172278080)
@@ -68,7 +68,7 @@ Partial Public Class MainForm
             ' Blank date and operator cells are filled before the date check, so they are compared
             ' using the picker's date. The filled cells stay filled if the save is then aborted.
             FillEmptyCellsWithDate(RecordsGridView, ResourceStrings.GetString(1172280321), EntryDatePicker.Value)
-            FillEmptyCellsWithText(RecordsGridView, ResourceStrings.GetString(1172287068), AppHost.MainApp.HomeForm.OperatorTextBox.Text)
+            FillEmptyCellsWithText(RecordsGridView, ResourceStrings.GetString(1172287068), AppHost.MainApp.GetUserListForm().NameTextBox.Text)
             Dim latestDate = CDate(GetLatestDate())
             Dim hasEarlierRows = HasRowsBefore(RecordsGridView, latestDate)
             If hasEarlierRows Then
@@ -110,7 +110,7 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub AddBlankRows(sender As Object, e As EventArgs)
         Try
-            Dim databaseName = AppHost.MainApp.HomeForm.DatabaseComboBox.SelectedItem.ToString
+            Dim databaseName = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim folder = ResourceStrings.GetString(1172278060) & databaseName & ResourceStrings.GetString(1172278054)
             Dim databasePath = folder & ResourceStrings.GetString(1172278027) & databaseName & ResourceStrings.GetString(1172278032)
             Dim connectionString = ResourceStrings.GetString(1172278141) & databasePath & ResourceStrings.GetString(1172278080)

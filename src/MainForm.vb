@@ -31,7 +31,7 @@ Partial Public Class MainForm
 
     Public Sub ExportToExcel()
         Try
-            Dim databaseName = AppHost.MainApp.HomeForm.DatabaseComboBox.SelectedItem.ToString
+            Dim databaseName = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim folder = ResourceStrings.GetString(1172278060) & databaseName & ResourceStrings.GetString(1172280973)
             Dim outputFile = New IO.FileInfo(folder & ResourceStrings.GetString(1172278234) & TitleTextBox.Text & Now.ToString(ResourceStrings.GetString(1172278226)) & ResourceStrings.GetString(1172281036))
             ' When the folder is missing, a message is shown and no file is created.

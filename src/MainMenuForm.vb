@@ -12,77 +12,77 @@ Public Class MainMenuForm
     Private Sub 员工基本资料ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EmployeesMenuItem.Click
         ' Each menu handler hides the main menu and shows the target screen's default instance.
         Me.Hide()
-        EmployeeForm.Show()
+        DataGridEditorForm.Show()
     End Sub
 
     Private Sub 客户基本资料ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArchiveMenuItem.Click
         Me.Hide()
-        SupplierForm.Show()
+        SecondaryGridEditorForm.Show()
     End Sub
 
     Private Sub 产品基本信息ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BackupMenuItem.Click
         Me.Hide()
-        StockPreviewForm.Show()
+        MainForm.Show()
     End Sub
 
     Private Sub 入库明细ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StatsMenuItem.Click
         Me.Hide()
-        PurchaseHistoryForm.Show()
+        GridEditorForm.Show()
     End Sub
 
     Private Sub 转换入库ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RestoreMenuItem.Click
         Me.Hide()
-        ConvertInboundForm.Show()
+        DataEntryForm.Show()
     End Sub
 
     Private Sub 销售明细ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProfileMenuItem.Click
         Me.Hide()
-        SalesDetailsForm.Show()
+        RecordGridForm2.Show()
     End Sub
 
     Private Sub 仓库基本信息ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExportMenuItem.Click
         Me.Hide()
-        WarehouseForm.Show()
+        OrderGridForm.Show()
     End Sub
 
     Private Sub 产品基本资料_Click(sender As Object, e As EventArgs) Handles ImportMenuItem.Click
         Me.Hide()
-        ProductForm.Show()
+        RecordGridForm.Show()
     End Sub
 
     Private Sub 入库异常记录ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DetailsMenuItem.Click
         Me.Hide()
-        InboundExceptionForm.Show()
+        ArchiveGridForm.Show()
     End Sub
 
     Private Sub 出库异常记录ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OptionsMenuItem.Click
         Me.Hide()
-        OutboundExceptionForm.Show()
+        ArchiveGridForm.Show()
     End Sub
 
     Private Sub 出库明细ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AccountMenuItem.Click
         Me.Hide()
-        OutboundDetailsForm.Show()
+        SheetViewerForm.Show()
     End Sub
 
     Private Sub 本月统计ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MonthlyStatsMenuItem.Click
         Me.Hide()
-        MonthlyStatsForm.Show()
+        BatchUpdateForm.Show()
     End Sub
 
     Private Sub 采购退货明细ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReportMenuItem.Click
         Me.Hide()
-        PurchaseDetailsForm.Show()
+        RecordEditForm.Show()
     End Sub
 
     Private Sub 采购明细ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintMenuItem.Click
         Me.Hide()
-        MonthlyPurchaseForm.Show()
+        SheetEditorForm.Show()
     End Sub
 
     Private Sub 采购退货明细ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SearchMenuItem.Click
         Me.Hide()
-        PurchaseReturnForm.Show()
+        GridEditorForm.Show()
     End Sub
 
     Private Sub MainMenuForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
@@ -98,21 +98,21 @@ Public Class MainMenuForm
     ''' </summary>
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LogoutMenuItem.Click
 
-        If EmployeeForm.IsDisposed = False Then EmployeeForm.Close()
-        If SupplierForm.IsDisposed = False Then SupplierForm.Close()
-        If WarehouseForm.IsDisposed = False Then WarehouseForm.Close()
-        If StockPreviewForm.IsDisposed = False Then StockPreviewForm.Close()
-        If ConvertInboundForm.IsDisposed = False Then ConvertInboundForm.Close()
-        If MonthlyPurchaseForm.IsDisposed = False Then MonthlyPurchaseForm.Close()
-        If PurchaseDetailsForm.IsDisposed = False Then PurchaseDetailsForm.Close()
-        If PurchaseReturnForm.IsDisposed = False Then PurchaseReturnForm.Close()
-        If PurchaseHistoryForm.IsDisposed = False Then PurchaseHistoryForm.Close()
-        If InboundExceptionForm.IsDisposed = False Then InboundExceptionForm.Close()
-        If OutboundExceptionForm.IsDisposed = False Then OutboundExceptionForm.Close()
-        If SalesDetailsForm.IsDisposed = False Then SalesDetailsForm.Close()
-        If ProductForm.IsDisposed = False Then ProductForm.Close()
+        If DataGridEditorForm.IsDisposed = False Then DataGridEditorForm.Close()
+        If SecondaryGridEditorForm.IsDisposed = False Then SecondaryGridEditorForm.Close()
+        If OrderGridForm.IsDisposed = False Then OrderGridForm.Close()
+        If MainForm.IsDisposed = False Then MainForm.Close()
+        If DataEntryForm.IsDisposed = False Then DataEntryForm.Close()
+        If SheetEditorForm.IsDisposed = False Then SheetEditorForm.Close()
+        If RecordEditForm.IsDisposed = False Then RecordEditForm.Close()
+        If GridEditorForm.IsDisposed = False Then GridEditorForm.Close()
+        If GridEditorForm.IsDisposed = False Then GridEditorForm.Close()
+        If ArchiveGridForm.IsDisposed = False Then ArchiveGridForm.Close()
+        If ArchiveGridForm.IsDisposed = False Then ArchiveGridForm.Close()
+        If RecordGridForm2.IsDisposed = False Then RecordGridForm2.Close()
+        If RecordGridForm.IsDisposed = False Then RecordGridForm.Close()
         Me.Hide()
-        LoginForm.Show()
+        UserListForm.Show()
     End Sub
 
     ''' <summary>
@@ -128,10 +128,10 @@ Public Class MainMenuForm
 
         ' All four database methods build the same path from the year picked on the login screen,
         ' so change them together. Example: "2023" gives the file "data
-        ' source=2023\\2023.archive.db3".
-        Dim year_task_db As String = LoginForm.ComboBox1.SelectedItem.ToString
-        Dim yeartaskconnstring1 = "data source=" & year_task_db & "\"
-        Dim yeartaskconnstring2 = yeartaskconnstring1 & "\" & year_task_db & ".archive.db3"
+        ' source=2023//2023.archive.db3".
+        Dim year_task_db As String = UserListForm.UserListBox.SelectedItem.ToString
+        Dim yeartaskconnstring1 = "data source=" & year_task_db & "/"
+        Dim yeartaskconnstring2 = yeartaskconnstring1 & "/" & year_task_db & ".archive.db3"
         Dim yeartaskconnstring3 = "Data Source=" & yeartaskconnstring2 & ";Version=3"
         sqliteconn4 = New SQLiteConnection(yeartaskconnstring3)
         Try
@@ -152,13 +152,13 @@ Public Class MainMenuForm
     End Function
 
     Public Sub BackupDatabase()
-        Dim his_db As String = LoginForm.ComboBox1.SelectedItem.ToString
-        Dim hisconnstring1 = "data source=" & his_db & "\"
-        Dim hisconnstring2 = hisconnstring1 & "\" & his_db & ".archive.db3"
+        Dim his_db As String = UserListForm.UserListBox.SelectedItem.ToString
+        Dim hisconnstring1 = "data source=" & his_db & "/"
+        Dim hisconnstring2 = hisconnstring1 & "/" & his_db & ".archive.db3"
         ' Example: year "2023" at 2024-01-02 15:30:00 gives
         ' StartupPath\202320240102153000.archive.db3. The name changes every second, so a clash
         ' only happens within the same second.
-        Dim backupconnstring As String = Application.StartupPath & "\" & his_db & Now.ToString("yyyyMMddHHmmss") & ".archive.db3"
+        Dim backupconnstring As String = Application.StartupPath & "/" & his_db & Now.ToString("yyyyMMddHHmmss") & ".archive.db3"
         If System.IO.File.Exists(backupconnstring) Then
             ' File.Copy without overwrite throws if the target exists, so any existing file is
             ' deleted first.
@@ -173,13 +173,13 @@ Public Class MainMenuForm
         Dim sqliteconn6 As SQLiteConnection
         Dim sqlitecmd6 As SQLiteCommand
 
-        Dim del_db As String = LoginForm.ComboBox1.SelectedItem.ToString
-        Dim delconnstring1 = "data source=" & del_db & "\"
-        Dim delconnstring2 = delconnstring1 & "\" & del_db & ".archive.db3"
+        Dim del_db As String = UserListForm.UserListBox.SelectedItem.ToString
+        Dim delconnstring1 = "data source=" & del_db & "/"
+        Dim delconnstring2 = delconnstring1 & "/" & del_db & ".archive.db3"
         Dim delconnstring3 = "Data Source=" & delconnstring2 & ";Version=3"
-        ' Drops the archive table on its own connection, outside the rollover transaction, so a
-        ' later rollback does not restore it.
-        Dim delclearsql As String = "DROP table archive;"
+        ' Empties the archive table on its own connection, outside the rollover transaction, so a
+        ' later rollback does not restore the old rows. The table stays for the inserts.
+        Dim delclearsql As String = "DELETE FROM archive;"
         sqliteconn6 = New SQLiteConnection(delconnstring3)
 
         Try
@@ -202,9 +202,9 @@ Public Class MainMenuForm
         Dim lastUpdate7 As Object
         Dim next_year As DateTime
 
-        Dim archdb As String = LoginForm.ComboBox1.SelectedItem.ToString
-        Dim archconnstring1 = "data source=" & archdb & "\"
-        Dim archconnstring2 = archconnstring1 & "\" & archdb & ".archive.db3"
+        Dim archdb As String = UserListForm.UserListBox.SelectedItem.ToString
+        Dim archconnstring1 = "data source=" & archdb & "/"
+        Dim archconnstring2 = archconnstring1 & "/" & archdb & ".archive.db3"
         Dim archconnstring3 = "Data Source=" & archconnstring2 & ";Version=3"
         sqliteconn7 = New SQLiteConnection(archconnstring3)
         Try
@@ -232,7 +232,7 @@ Public Class MainMenuForm
         ElseIf IsDecemberSelected() = False Then
             MsgBox("请确认是否跨越了新年度再进行归档")
         Else
-            ' The backup runs before anything is dropped. If the copy throws, the handler stops
+            ' The backup runs before anything is deleted. If the copy throws, the handler stops
             ' with the database unchanged.
             BackupDatabase()
             Dim next_year As Int64
@@ -249,9 +249,9 @@ Public Class MainMenuForm
             Dim mySQLiteDataTable As DataTable
             Dim mySQLiteTransaction As SQLiteTransaction
 
-            Dim his_dbsaved As String = LoginForm.ComboBox1.SelectedItem.ToString
-            Dim hisconnstring1 = "data source=" & his_dbsaved & "\"
-            Dim hisconnstring2 = hisconnstring1 & "\" & his_dbsaved & ".archive.db3"
+            Dim his_dbsaved As String = UserListForm.UserListBox.SelectedItem.ToString
+            Dim hisconnstring1 = "data source=" & his_dbsaved & "/"
+            Dim hisconnstring2 = hisconnstring1 & "/" & his_dbsaved & ".archive.db3"
             Dim hisconnstring3 = "Data Source=" & hisconnstring2 & ";Version=3"
             Using mySQLiteConnection As SQLiteConnection = New SQLiteConnection(hisconnstring3)
 
@@ -260,12 +260,12 @@ Public Class MainMenuForm
 
                 mySQLiteDataTable = New DataTable
                 ' Fill opens and closes the connection itself. The rows must be held in memory
-                ' before CreateYearTable drops the table.
+                ' before CreateYearTable empties the table.
                 mySQLiteDataAdapter.Fill(mySQLiteDataTable)
 
-                ' This drop is committed on its own. The transaction below covers only the
-                ' inserts, so after a failure the copy made at 511 is the only full copy of the
-                ' old rows.
+                ' This delete is committed on its own. The transaction below covers only the
+                ' inserts, so after a failure the copy made by BackupDatabase is the only full
+                ' copy of the old rows.
                 CreateYearTable()
 
                 mySQLiteConnection.Open()
@@ -311,7 +311,7 @@ Public Class MainMenuForm
     End Sub
 
     Private Sub MainMenuForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        FormStyler.ApplyStyle(Me)
+        FormStyler.CenterToScreen(Me)
     End Sub
 
     Private Sub MainMenuForm_HelpButtonClicked(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.HelpButtonClicked
@@ -319,7 +319,7 @@ Public Class MainMenuForm
             ' The help file is looked for next to the executing assembly. If it is missing,
             ' nothing happens. Process.Start opens it with the viewer registered for .chm files.
             Dim executablepath As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location)
-            Dim manualfile = executablepath & "\product-stock.chm"
+            Dim manualfile = executablepath & "/product-stock.chm"
             If System.IO.File.Exists(manualfile) Then
                 System.Diagnostics.Process.Start(manualfile)
             End If

@@ -37,7 +37,7 @@ Partial Public NotInheritable Class OrderGridForm
 
     Public Sub ExportToExcel()
         Try
-            Dim MdBase As String = AppHost.MainApp.GetMdBase.ComboBox1.SelectedItem.ToString
+            Dim MdBase As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim ExcelFloder As String = ResourceStrings.GetString(1172278060) & MdBase & "\导出\"
 
             ' The name is the search text plus a timestamp. A second export with the same name and
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class OrderGridForm
 #Region "---导入---"
     Public Sub LoadGridData()
         Try
-            Dim MdBase As String = AppHost.MainApp.GetMdBase.ComboBox1.SelectedItem.ToString
+            Dim MdBase As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim BaseFloderConnectionString As String = ResourceStrings.GetString(1172278060) & MdBase & ResourceStrings.GetString(1172278054)
 
             Dim tblConstr As String = BaseFloderConnectionString & ResourceStrings.GetString(1172278027) & MdBase & ResourceStrings.GetString(1172278032)
@@ -153,7 +153,7 @@ Partial Public NotInheritable Class OrderGridForm
             ' Defaults are filled in before the date check, so rows given the picker's date also
             ' take part in that check.
             RecordGrid.FillEmptyCellsWithDate(G_Solery, "dCreateTime", DateTimePicker1.Value)
-            RecordGrid.FillEmptyCellsWithText(G_Solery, ResourceStrings.GetString(1172287068), AppHost.MainApp.GetMdBase.txt_MtlName.Text)
+            RecordGrid.FillEmptyCellsWithText(G_Solery, ResourceStrings.GetString(1172287068), AppHost.MainApp.GetUserListForm().NameTextBox.Text)
 
             Dim CMaterial As DateTime = CType(RecordGrid.GetLatestDate(), DateTime)
 
@@ -208,7 +208,7 @@ Partial Public NotInheritable Class OrderGridForm
     ''' </summary>
     Private Sub Cmd_GAddOne_Click(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            Dim MdBase As String = AppHost.MainApp.GetMdBase.ComboBox1.SelectedItem.ToString
+            Dim MdBase As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim BaseFloderConnectionString As String = ResourceStrings.GetString(1172278060) & MdBase & ResourceStrings.GetString(1172278054)
             Dim tblConstr As String = BaseFloderConnectionString & ResourceStrings.GetString(1172278027) & MdBase & ResourceStrings.GetString(1172278032)
 

@@ -50,8 +50,8 @@ Partial Public NotInheritable Class RecordEditForm
     Public Sub ExportToExcelWithDate()
         Try
 
-            Dim db名称 As String = AppHost.MainApp.GetMainForm().GetDatabaseComboBox().SelectedItem.ToString
-            Dim 导出路径 As String = 程序exe所在路径 + db名称 + "-导出文件\"
+            Dim db名称 As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
+            Dim 导出路径 As String = DBUtil.GetDBPath + db名称 + "-导出文件/"
             ' The minute-level stamp follows the title with no separator. Two exports in the same
             ' minute replace each other.
             Dim 导出文件 As New FileInfo(导出路径 + "标签打印-" + Me.GetTitleLabel().Text + Now.ToString(("yyyyMMdd-HHmm")) + ".xlsx")
@@ -99,9 +99,9 @@ Partial Public NotInheritable Class RecordEditForm
     Public Sub LoadTableWithDatabase()
         Try
             '选数据表
-            Dim db名称 As String = AppHost.MainApp.GetMainForm().GetDatabaseComboBox().SelectedItem.ToString
-            Dim sql明细表 As String = 程序exe所在路径 + db名称 + "\"
-            Dim sql处理后的数据表 As String = sql明细表 + "\" + db名称 + ".db"
+            Dim db名称 As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
+            Dim sql明细表 As String = DBUtil.GetDBPath + db名称 + "/"
+            Dim sql处理后的数据表 As String = sql明细表 + "/" + db名称 + ".db"
             Dim 标签打印数据表 As String = "data Source=" + sql处理后的数据表 + ";Integrated Security=True"
 
             _dataAdapter = New SQLiteDataAdapter("select * from 标签打印", 标签打印数据表)
@@ -189,7 +189,7 @@ Partial Public NotInheritable Class RecordEditForm
             ' These run before the date check, so the values they write are included in what
             ' HasRowsBefore examines.
             RecordGrid.FillEmptyCellsWithDate(GetDataGrid(), "日期", GetDatePicker().Value)
-            RecordGrid.FillEmptyCellsWithText(GetDataGrid(), "操作员", AppHost.MainApp.GetMainForm().GetOperatorTextBox().Text)
+            RecordGrid.FillEmptyCellsWithText(GetDataGrid(), "操作员", AppHost.MainApp.GetUserListForm().NameTextBox.Text)
 
             ' CDate throws when the latest date can't be converted, which stops the save in the
             ' handler below.
@@ -243,9 +243,9 @@ Partial Public NotInheritable Class RecordEditForm
     Private Sub AppendBlankRows(ByVal sender As Object, ByVal e As EventArgs)
         Try
 
-            Dim db名称 As String = AppHost.MainApp.GetMainForm().GetDatabaseComboBox().SelectedItem.ToString
-            Dim sql明细表 As String = 程序exe所在路径 + db名称 + "\"
-            Dim sql处理后的数据表 As String = sql明细表 + "\" + db名称 + ".db"
+            Dim db名称 As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
+            Dim sql明细表 As String = DBUtil.GetDBPath + db名称 + "/"
+            Dim sql处理后的数据表 As String = sql明细表 + "/" + db名称 + ".db"
             Dim 标签打印数据表 As String = "data Source=" + sql处理后的数据表 + ";Integrated Security=True"
 
             _dataAdapter = New SQLiteDataAdapter("select * from 标签打印", 标签打印数据表)

@@ -7,7 +7,7 @@ Partial Module RecordGrid
         ' rows read before the error.
         Try
             Items = New List(Of NamedItem)
-            Dim databaseName = AppHost.MainApp.HomeForm.DatabaseComboBox.SelectedItem.ToString
+            Dim databaseName = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             ' The folder, file and connection string are built the same way in
             ' LoadTableFromDatabase and AddBlankRows, so all three must change together.
             Dim folder = ResourceStrings.GetString(1172278060) & databaseName & ResourceStrings.GetString(1172278054)

@@ -85,11 +85,11 @@ Module RecordGrid
     ''' 【操作数据库】获取当前数据库中写入的最大日期
     ''' </summary>
     Public Function GetLatestDate() As Object
-        Dim 当前数据库 As String = frm商品库进销存主界面.__nac635a045490481bc89d28c2.SelectedItem.ToString
-        ' Each database lives at basepath\name\name.db, where name is the item selected on the
-        ' main form.
-        Dim 目录 As String = basepath & "\" & 当前数据库
-        Dim 数据库文件 As String = 目录 & "\" & 当前数据库 & ".db"
+        Dim 当前数据库 As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
+        ' Each database lives at GetDBPath/name/name.db, where name is the keeper selected on the
+        ' start screen.
+        Dim 目录 As String = DBUtil.GetDBPath & "/" & 当前数据库
+        Dim 数据库文件 As String = 目录 & "/" & 当前数据库 & ".db"
         ' Date Format makes the provider read and write dates as yyyy-MM-dd text, and that text
         ' sorts in date order, so max() returns the latest date.
         Dim 连接字符串 As String = "Data Source=" & 数据库文件 & ";Date Format=yyyy-MM-dd;"
@@ -133,9 +133,9 @@ Module RecordGrid
     ''' 一次性写入所有数据
     ''' </summary>
     Friend Sub RecalculateBalances()
-        Dim 当前数据库 As String = frm商品库进销存主界面.__nac635a045490481bc89d28c2.SelectedItem.ToString
-        Dim 目录 As String = basepath & "\" & 当前数据库
-        Dim 数据库文件 As String = 目录 & "\" & 当前数据库 & ".db"
+        Dim 当前数据库 As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
+        Dim 目录 As String = DBUtil.GetDBPath & "/" & 当前数据库
+        Dim 数据库文件 As String = 目录 & "/" & 当前数据库 & ".db"
         Dim 连接字符串 As String = "Data Source=" & 数据库文件 & ";Date Format=yyyy-MM-dd;"
         Using connection As New System.Data.SQLite.SQLiteConnection(连接字符串)
             connection.Open()
@@ -248,9 +248,9 @@ Module RecordGrid
     ''' 清空所有数据
     ''' </summary>
     Friend Sub ExecuteSchemaCommand()
-        Dim 当前数据库 As String = frm商品库进销存主界面.__nac635a045490481bc89d28c2.SelectedItem.ToString
-        Dim 目录 As String = basepath & "\" & 当前数据库
-        Dim 数据库文件 As String = 目录 & "\" & 当前数据库 & ".db"
+        Dim 当前数据库 As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
+        Dim 目录 As String = DBUtil.GetDBPath & "/" & 当前数据库
+        Dim 数据库文件 As String = 目录 & "/" & 当前数据库 & ".db"
         Dim 连接字符串 As String = "Data Source=" & 数据库文件 & ";Date Format=yyyy-MM-dd;"
         Using connection As New System.Data.SQLite.SQLiteConnection(连接字符串)
             connection.Open()
@@ -328,7 +328,7 @@ Module RecordGrid
         Public Property Code As String
         Public Property Name As String
         Public Property Category As String
-        Public Property Description As String
-        Public Property Reference As String
+        Public Property Specification As String
+        Public Property Unit As String
     End Class
 End Module

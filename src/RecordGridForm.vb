@@ -60,8 +60,8 @@ Partial Public NotInheritable Class RecordGridForm
     Public Sub ExportToExcel()
         Try
 
-            Dim db名称 As String = AppHost.MainApp.GetMainForm().GetDatabaseComboBox().SelectedItem.ToString
-            Dim 导出路径 As String = 程序exe所在路径 + db名称 + "-导出文件\"
+            Dim db名称 As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
+            Dim 导出路径 As String = DBUtil.GetDBPath + db名称 + "-导出文件/"
             Dim 导出文件 As New FileInfo(导出路径 + "标签打印-" + Me.GetTitleLabel().Text + ".xlsx")
 
             ' The export folder is never created here, so the export stops until it exists.
@@ -105,9 +105,9 @@ Partial Public NotInheritable Class RecordGridForm
         Try
 
             '选数据表
-            Dim db名称 As String = AppHost.MainApp.GetMainForm().GetDatabaseComboBox().SelectedItem.ToString
-            Dim sql明细表 As String = 程序exe所在路径 + db名称 + "\"
-            Dim sql处理后的数据表 As String = sql明细表 + "\" + db名称 + ".db"
+            Dim db名称 As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
+            Dim sql明细表 As String = DBUtil.GetDBPath + db名称 + "/"
+            Dim sql处理后的数据表 As String = sql明细表 + "/" + db名称 + ".db"
             Dim 标签打印数据表 As String = "data Source=" + sql处理后的数据表 + ";Integrated Security=True"
 
             ' Kept in the field so ValidateAndSave writes back through the same adapter and query.
@@ -251,9 +251,9 @@ Partial Public NotInheritable Class RecordGridForm
         Try
 
             '选数据表
-            Dim db名称 As String = AppHost.MainApp.GetMainForm().GetDatabaseComboBox().SelectedItem.ToString
-            Dim sql明细表 As String = 程序exe所在路径 + db名称 + "\"
-            Dim sql处理后的数据表 As String = sql明细表 + "\" + db名称 + ".db"
+            Dim db名称 As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
+            Dim sql明细表 As String = DBUtil.GetDBPath + db名称 + "/"
+            Dim sql处理后的数据表 As String = sql明细表 + "/" + db名称 + ".db"
             Dim 标签打印数据表 As String = "data Source=" + sql处理后的数据表 + ";Integrated Security=True"
 
             _dataAdapter = New SQLiteDataAdapter("select * from 标签打印", 标签打印数据表)
@@ -281,5 +281,53 @@ Partial Public NotInheritable Class RecordGridForm
 
             ErrorLogger.LogException(ex)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Gives each product (编号) that has no entry in 每日库存 this month its entry, dated today.
+    ''' </summary>
+    Private Sub SaveMonthlyEntries()
+        ExecuteOnLedger("INSERT INTO 每日库存 (商品名称, 最后日期) SELECT 编号, @today FROM 标签打印 WHERE 编号 IS NOT NULL AND 编号 NOT IN (SELECT 商品名称 FROM 每日库存 WHERE 最后日期 >= @monthStart AND 商品名称 IS NOT NULL)")
+    End Sub
+
+    ''' <summary>
+    ''' Dates the saved rows that carry no 最后日期 with today, the date the ledger check reads.
+    ''' </summary>
+    Private Sub SaveRows()
+        ExecuteOnLedger("UPDATE 标签打印 SET 最后日期 = @today WHERE 最后日期 IS NULL")
+    End Sub
+
+    ''' <summary>
+    ''' An entry with no opening stock (上次库存数量) starts from its product's 数量.
+    ''' </summary>
+    Private Sub ApplyInitialSchema()
+        ExecuteOnLedger("UPDATE 每日库存 SET 上次库存数量 = (SELECT 数量 FROM 标签打印 WHERE 编号 = 每日库存.商品名称) WHERE 上次库存数量 IS NULL")
+    End Sub
+
+    Private Sub ApplyUpdateSchema()
+        RecordGrid.RecalculateBalances()
+    End Sub
+
+    ''' <summary>
+    ''' Drops the ledger entries of products that were deleted from the grid.
+    ''' </summary>
+    Private Sub ApplyPatchSchema()
+        ExecuteOnLedger("DELETE FROM 每日库存 WHERE 商品名称 NOT IN (SELECT 编号 FROM 标签打印 WHERE 编号 IS NOT NULL)")
+    End Sub
+
+    ''' <summary>
+    ''' Runs one statement on the keeper's N/N.db, with @today and @monthStart bound.
+    ''' </summary>
+    Private Sub ExecuteOnLedger(ByVal sql As String)
+        Dim db名称 As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
+        Dim sql处理后的数据表 As String = DBUtil.GetDBPath + db名称 + "/" + db名称 + ".db"
+        Using connection As New SQLiteConnection(DBUtil.GetConnectionString(sql处理后的数据表))
+            connection.Open()
+            Using command As New SQLiteCommand(sql, connection)
+                command.Parameters.AddWithValue("@today", Today.ToString(DBUtil.AppLsfs))
+                command.Parameters.AddWithValue("@monthStart", New Date(Today.Year, Today.Month, 1).ToString(DBUtil.AppLsfs))
+                command.ExecuteNonQuery()
+            End Using
+        End Using
     End Sub
 End Class

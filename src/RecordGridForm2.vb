@@ -36,8 +36,8 @@ Partial Public NotInheritable Class RecordGridForm2
 
     Public Sub ExportToExcel()
         Try
-            Dim dbName As String = AppHost.MainApp.MainForm.UserList.SelectedItem.ToString()
-            Dim folder As String = DBUtil.GetDBPath & dbName & "\"
+            Dim dbName As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString()
+            Dim folder As String = DBUtil.GetDBPath & dbName & "/"
             Dim f As FileInfo = New FileInfo(folder & ImportDataFileName.Text & Now.ToString("yyyyMMdd") & ".xlsx")
             If Not Directory.Exists(folder) Then
                 MsgBox("数据库文件不存在" & folder)
@@ -67,8 +67,8 @@ Partial Public NotInheritable Class RecordGridForm2
 
     Public Sub LoadDataFromDatabase()
         Try
-            Dim dbName As String = AppHost.MainApp.MainForm.UserList.SelectedItem.ToString()
-            Dim database As String = DBUtil.GetDBPath & dbName & "\"
+            Dim dbName As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString()
+            Dim database As String = DBUtil.GetDBPath & dbName & "/"
             Dim maindatabase As String = database & dbName & "main.db"
             Dim ConnectionString As String = DBUtil.GetConnectionString(maindatabase)
             myDataApk = New SQLiteDataAdapter("SELECT * FROM 销售数据", ConnectionString)
@@ -120,7 +120,7 @@ Partial Public NotInheritable Class RecordGridForm2
                 End If
             Next
             RecordGrid.FillEmptyCellsWithDate(ViewData, ColDate.Name, ValueBuyerName.Value)
-            RecordGrid.FillEmptyCellsWithText(ViewData, ColOperator.Name, AppHost.MainApp.MainForm.OperatorName.Text)
+            RecordGrid.FillEmptyCellsWithText(ViewData, ColOperator.Name, AppHost.MainApp.GetUserListForm().NameTextBox.Text)
             Dim dateVal As Date = CDate(RecordGrid.GetLatestDate())
             If RecordGrid.HasRowsBefore(ViewData, dateVal) Then
                 MsgBox("已经找到日期一样的销售数据保存")
@@ -153,8 +153,8 @@ Partial Public NotInheritable Class RecordGridForm2
 
     Private Sub RowAdd_Click(sender As Object, e As EventArgs)
         Try
-            Dim dbName As String = AppHost.MainApp.MainForm.UserList.SelectedItem.ToString()
-            Dim database As String = DBUtil.GetDBPath & dbName & "\"
+            Dim dbName As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString()
+            Dim database As String = DBUtil.GetDBPath & dbName & "/"
             Dim maindatabase As String = database & dbName & "main.db"
             Dim ConnectionString As String = DBUtil.GetConnectionString(maindatabase)
             myDataApk = New SQLiteDataAdapter("SELECT * FROM 销售数据", ConnectionString)

@@ -30,14 +30,14 @@ Partial Public Class SecondaryGridEditorForm
     End Sub
 
     ''' <summary>
-    ''' Writes the grid to a new workbook under AppSetPath &amp; folder &amp; "\导出\", named from
-    ''' txtOut plus the current time in AppLsfs form. With folder "A" the directory is AppSetPath
-    ''' &amp; "A\导出\".
+    ''' Writes the grid to a new workbook under DBUtil.GetDBPath &amp; folder &amp; "/导出/", named from
+    ''' txtOut plus the current time in AppLsfs form. With folder "A" the directory is DBUtil.GetDBPath
+    ''' &amp; "A/导出/".
     ''' </summary>
     Public Sub ExportToExcel()
         Try
-            Dim FolderName As String = AppHost.MainApp.GetParentForm().cmbType.SelectedItem.ToString
-            Dim FilePath As String = AppSetPath & FolderName & "\导出\"
+            Dim FolderName As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
+            Dim FilePath As String = DBUtil.GetDBPath & FolderName & "/导出/"
             Dim file As New System.IO.FileInfo(FilePath & txtOut.Text & Now.ToString(AppLsfs) & ".xls")
 
             ' A missing export folder stops the export and is not created here.
@@ -71,9 +71,9 @@ Partial Public Class SecondaryGridEditorForm
 
     Public Sub LoadTableFromDatabase()
         Try
-            Dim FolderName As String = AppHost.MainApp.GetParentForm().cmbType.SelectedItem.ToString
-            Dim Dbsdfpath As String = AppSetPath & FolderName & ".ydc"
-            Dim Dbsjkpath As String = Dbsdfpath & "\" & FolderName & "基础资料.sdf"
+            Dim FolderName As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
+            Dim Dbsdfpath As String = DBUtil.GetDBPath & FolderName & ".ydc"
+            Dim Dbsjkpath As String = Dbsdfpath & "/" & FolderName & "基础资料.sdf"
             Dim connectionString As String = "DataSource=" & Dbsjkpath
             ' "where 0=1" loads only the schema and no rows, while the command builder derives
             ' insert, update and delete commands from this select for da.Update.
@@ -132,7 +132,7 @@ Partial Public Class SecondaryGridEditorForm
                 End If
             Next
             RecordGrid.FillEmptyCellsWithDate(dgv, "新增时间", dtp1.Value)
-            RecordGrid.FillEmptyCellsWithText(dgv, "操作员", AppHost.MainApp.GetParentForm().LabelId.Text)
+            RecordGrid.FillEmptyCellsWithText(dgv, "操作员", AppHost.MainApp.GetUserListForm().NameTextBox.Text)
             Dim dtTime2 As DateTime = RecordGrid.GetLatestDate()
             Dim Countvalue As Boolean = RecordGrid.HasRowsBefore(dgv, dtTime2)
             If Countvalue = True Then
@@ -173,9 +173,9 @@ Partial Public Class SecondaryGridEditorForm
 
     Private Sub SecondaryGridEditorForm_Load(sender As Object, e As EventArgs)
         Try
-            Dim FolderName As String = AppHost.MainApp.GetParentForm().cmbType.SelectedItem.ToString
-            Dim Dbsdfpath As String = AppSetPath & FolderName & ".ydc"
-            Dim Dbsjkpath As String = Dbsdfpath & "\" & FolderName & "基础资料.sdf"
+            Dim FolderName As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
+            Dim Dbsdfpath As String = DBUtil.GetDBPath & FolderName & ".ydc"
+            Dim Dbsjkpath As String = Dbsdfpath & "/" & FolderName & "基础资料.sdf"
             Dim connectionString As String = "DataSource=" & Dbsjkpath
             da = New System.Data.SQLite.SQLiteDataAdapter("select * from 供货商 where 0=1", connectionString)
             Dim cb As New System.Data.SQLite.SQLiteCommandBuilder(da)

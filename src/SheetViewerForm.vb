@@ -46,7 +46,7 @@ Partial Public NotInheritable Class SheetViewerForm
     End Sub
     Public Sub ExportToExcelAlternate()
         Try
-            Dim strkcck As String = AppHost.MainApp.GetMainForm().仓库.SelectedItem.ToString
+            Dim strkcck As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim strdir As String = ResourceStrings.GetString(1172278060) + strkcck + "库存"
             ' The name is the date box text followed by today's date in year年month月day日 form, so a
             ' second export on the same day replaces the first.
@@ -80,7 +80,7 @@ Partial Public NotInheritable Class SheetViewerForm
     End Sub
     Public Sub LoadData()
         Try
-            Dim strKcck As String = AppHost.MainApp.GetMainForm().仓库.SelectedItem.ToString
+            Dim strKcck As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim strDirectory As String = ResourceStrings.GetString(1172278060) + strKcck + ResourceStrings.GetString(1172278054)
             Dim strDatabasename As String = strDirectory + "\" + strKcck + ResourceStrings.GetString(1172278032)
             Dim strDataSource As String = "data source=" + strDatabasename + ".db"
@@ -157,7 +157,7 @@ Partial Public NotInheritable Class SheetViewerForm
             Next
             '第二步：更新数据库;
             RecordGrid.FillEmptyCellsWithDate(DataGridView1, ResourceStrings.GetString(1172280321), 日期.Value)
-            RecordGrid.FillEmptyCellsWithText(DataGridView1, ResourceStrings.GetString(1172287068), AppHost.MainApp.GetMainForm().仓库名称.Text)
+            RecordGrid.FillEmptyCellsWithText(DataGridView1, ResourceStrings.GetString(1172287068), AppHost.MainApp.GetUserListForm().NameTextBox.Text)
             '1.再检查时间,如果时间和第一个不一致，就让他报错;
             Dim dat出库日期 As Date = CDate(RecordGrid.GetLatestDate())
             ' Aborts before the write; the cells filled above stay in the grid, so saving again
@@ -217,7 +217,7 @@ Partial Public NotInheritable Class SheetViewerForm
     End Sub
     Private Sub 产品出库窗口_增加一行(sender As Object, e As EventArgs)
         Try
-            Dim strKcck As String = AppHost.MainApp.GetMainForm().仓库.SelectedItem.ToString
+            Dim strKcck As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim strDirectory As String = ResourceStrings.GetString(1172278060) + strKcck + ResourceStrings.GetString(1172278054)
             Dim strDatabasename As String = strDirectory + "\" + strKcck + ResourceStrings.GetString(1172278032)
             Dim strDataSource As String = "data source=" + strDatabasename + ".db"

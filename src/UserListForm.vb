@@ -8,7 +8,7 @@ Public Class UserListForm
 
     Private Sub OnBackClick(ByVal sender As Object, ByVal e As EventArgs) Handles BackButton.Click
         Me.Hide()
-        AppHost.MainApp.asi().Show()
+        AddUserForm.Show()
     End Sub
 
     Private Overloads Sub OnVisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
@@ -30,6 +30,6 @@ Public Class UserListForm
     End Sub
 
     Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles MyBase.Load
-        FormStyler.afk(Me)
+        FormStyler.CenterToScreen(Me)
     End Sub
 End Class
