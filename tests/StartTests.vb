@@ -1,11 +1,128 @@
+Imports System.ComponentModel
+
 Public Class StartTests
+    Inherits ScreenTest
 
     <Fact>
-    Public Sub TheKeeperListShowsTheStoredKeepers()
+    Public Sub TheKeeperListShowsTheStoredKeepersEachTimeItShows()
+        Dim start = AppHost.MainApp.GetUserListForm()
         ApplicationSettings.Settings.userNames = "甲,乙"
+        start.Show()
+        start.Hide()
+        ApplicationSettings.Settings.userNames = "甲,乙,丙"
+        start.Show()
+        Assert.Equal({"甲", "乙", "丙"}, start.UserListBox.Items.Cast(Of String).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub AddingAKeeperStoresTheNameAndShowsTheListAgain()
+        ApplicationSettings.Settings.userNames = "甲"
         Dim start = AppHost.MainApp.GetUserListForm()
         start.Show()
-        Assert.Equal({"甲", "乙"}, start.UserListBox.Items.Cast(Of String).ToArray())
-        start.Hide()
+        start.BackButton.PerformClick()
+        Dim add = Application.OpenForms.OfType(Of AddUserForm).Single()
+        Assert.False(start.Visible)
+        add.FirstTextBox.Text = "乙"
+        add.ConfirmButton.PerformClick()
+        Assert.Equal("甲,乙", ApplicationSettings.Settings.userNames)
+        Assert.False(add.Visible)
+        Assert.True(start.Visible)
+        Assert.Contains("乙", start.UserListBox.Items.Cast(Of String))
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyKeeperNameIsRefused()
+        ApplicationSettings.Settings.userNames = "甲"
+        AppHost.MainApp.GetUserListForm().Show()
+        AppHost.MainApp.GetUserListForm().BackButton.PerformClick()
+        Dim add = Application.OpenForms.OfType(Of AddUserForm).Single()
+        add.ConfirmButton.PerformClick()
+        Assert.Equal("请输入仓库管理员名称", Box.LastText)
+        Assert.Equal("甲", ApplicationSettings.Settings.userNames)
+        Assert.True(add.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheAddFormShowsTheList()
+        Dim start = AppHost.MainApp.GetUserListForm()
+        start.Show()
+        start.BackButton.PerformClick()
+        Application.OpenForms.OfType(Of AddUserForm).Single().Close()
+        Assert.True(start.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub LoggingInAndRemovingAKeeperStopAtTheHiddenStrings()
+        ApplicationSettings.Settings.userNames = Keeper.Name
+        Dim start = AppHost.MainApp.GetUserListForm()
+        Menu.Hide()
+        start.Show()
+        start.UserListBox.SelectedIndex = 0
+        start.ExitButton.PerformClick()
+        Assert.Contains("1172278060", Box.LastText)
+        Assert.False(Menu.Visible)
+        start.ConfirmButton.PerformClick()
+        Assert.Contains("1172284660", Box.LastText)
+        Assert.Equal(Keeper.Name, ApplicationSettings.Settings.userNames)
+    End Sub
+
+    <Fact>
+    Public Sub EachMenuItemOpensItsScreenAndClosingItShowsTheMenuAgain()
+        Dim screens As New Dictionary(Of ToolStripMenuItem, Type) From {
+            {Menu.EmployeesMenuItem, GetType(DataGridEditorForm)}, {Menu.ArchiveMenuItem, GetType(SecondaryGridEditorForm)},
+            {Menu.ExportMenuItem, GetType(OrderGridForm)}, {Menu.ImportMenuItem, GetType(RecordGridForm)},
+            {Menu.BackupMenuItem, GetType(MainForm)}, {Menu.RestoreMenuItem, GetType(DataEntryForm)},
+            {Menu.PrintMenuItem, GetType(SheetEditorForm)}, {Menu.ReportMenuItem, GetType(RecordEditForm)},
+            {Menu.SearchMenuItem, GetType(GridEditorForm)}, {Menu.StatsMenuItem, GetType(GridEditorForm)},
+            {Menu.DetailsMenuItem, GetType(ArchiveGridForm)}, {Menu.OptionsMenuItem, GetType(ArchiveGridForm)},
+            {Menu.MonthlyStatsMenuItem, GetType(BatchUpdateForm)}, {Menu.ProfileMenuItem, GetType(RecordGridForm2)},
+            {Menu.AccountMenuItem, GetType(SheetViewerForm)}}
+        For Each pair In screens
+            pair.Key.PerformClick()
+            Dim screen = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Visible AndAlso f IsNot Menu)
+            Assert.IsType(pair.Value, screen)
+            Assert.False(Menu.Visible)
+            screen.Close()
+            Assert.True(Menu.Visible, pair.Value.Name)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub LoggingOutClosesTheScreensAndShowsTheKeeperList()
+        Dim screen = Open(Of RecordGridForm2)(Menu.ProfileMenuItem)
+        Menu.LogoutMenuItem.PerformClick()
+        Assert.True(screen.IsDisposed)
+        Assert.False(Menu.Visible)
+        Assert.True(AppHost.MainApp.GetUserListForm().Visible)
+    End Sub
+
+    <Fact>
+    Public Sub HelpDoesNothingWithoutTheManual()
+        File.Delete(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "product-stock.chm"))
+        UserInput.Raise(Menu, "OnHelpButtonClicked", New CancelEventArgs())
+        Assert.Empty(Box.Texts)
+    End Sub
+
+    <Fact>
+    Public Sub TheRollOverKeepsEachArchiveRowDatedTheNewYear()
+        Dim archive = "data source=" & Keeper.Name & "/" & Keeper.Name & ".archive.db3"
+        Keeper.Execute(archive, "INSERT INTO archive (label_outbound, label_name, label_stock, label_introduction) VALUES ('2025-12-15', 'A', 3, 'x'), ('2025-12-20', 'B', 4, 'y')")
+        For Each old In Directory.GetFiles(Application.StartupPath, Keeper.Name & "*.archive.db3") : File.Delete(old) : Next
+        Menu.RolloverMenuItem.PerformClick()
+        Dim rows = Keeper.Query(archive, "SELECT label_name, label_stock, label_introduction FROM archive ORDER BY label_name")
+        Assert.Equal({"A", "B"}, rows.AsEnumerable().Select(Function(r) r.Field(Of String)(0)))
+        Assert.Equal(3.0, rows.Rows(0)(1))
+        Assert.All(rows.AsEnumerable(), Sub(r) Assert.Equal("2026-01-01 00:00:01.000", r(2)))
+        Assert.Single(Directory.GetFiles(Application.StartupPath, Keeper.Name & "*.archive.db3"))
+        Assert.StartsWith("归档完成", Box.LastText)
+    End Sub
+
+    <Fact>
+    Public Sub TheRollOverOutsideDecemberChangesNothing()
+        Dim archive = "data source=" & Keeper.Name & "/" & Keeper.Name & ".archive.db3"
+        Keeper.Execute(archive, "INSERT INTO archive (label_outbound, label_name, label_introduction) VALUES ('2025-11-15', 'A', 'x')")
+        Menu.RolloverMenuItem.PerformClick()
+        Assert.Equal("请确认是否跨越了新年度再进行归档", Box.LastText)
+        Assert.Equal("x", Keeper.Query(archive, "SELECT label_introduction FROM archive").Rows(0)(0))
     End Sub
 End Class

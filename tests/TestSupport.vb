@@ -63,7 +63,7 @@ Friend Module Keeper
             If Directory.Exists(folderPath) Then Directory.Delete(folderPath, True)
             Directory.CreateDirectory(folderPath)
         Next
-        Dim schema As String = File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(Keeper).Assembly.Location), "schema.sql"))
+        Dim schema As String = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "schema.sql"))
         For Each dbFile As String In {LedgerFile, Folder & Name & "main.db", DBUtil.GetDBPath() & Name & ".ydc/" & Name & "基础资料.sdf", "data source=" & Name & "/" & Name & ".archive.db3"}
             Execute(dbFile, schema)
         Next
@@ -117,3 +117,34 @@ Friend Module UserInput
         Return CType(grid.DataSource, DataTable)
     End Function
 End Module
+
+''' <summary>
+''' A test on the program's screens: a keeper made from schema.sql, chosen on the start screen, and
+''' the main menu shown as the login shows it. Every screen left open is closed afterwards.
+''' </summary>
+Public MustInherit Class ScreenTest
+    Implements IDisposable
+
+    Friend ReadOnly Box As New MessageBoxCloser
+    Friend ReadOnly Menu As MainMenuForm
+
+    Protected Sub New()
+        Keeper.Make()
+        Menu = AppHost.MainApp.GetMainForm()
+        Menu.Show()
+    End Sub
+
+    Friend Function Open(Of T As Form)(item As ToolStripMenuItem) As T
+        item.PerformClick()
+        Return Application.OpenForms.OfType(Of T).Single()
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each screen In Application.OpenForms.Cast(Of Form).Where(Function(f) TypeOf f IsNot MainMenuForm AndAlso TypeOf f IsNot UserListForm).ToList()
+            screen.Close()
+        Next
+        Menu.Hide()
+        AppHost.MainApp.GetUserListForm().Hide()
+        Box.Dispose()
+    End Sub
+End Class
