@@ -324,8 +324,8 @@ Partial Public NotInheritable Class RecordGridForm
         Using connection As New SQLiteConnection(DBUtil.GetConnectionString(sql处理后的数据表))
             connection.Open()
             Using command As New SQLiteCommand(sql, connection)
-                command.Parameters.AddWithValue("@today", Today.ToString(DBUtil.AppLsfs))
-                command.Parameters.AddWithValue("@monthStart", New Date(Today.Year, Today.Month, 1).ToString(DBUtil.AppLsfs))
+                command.Parameters.AddWithValue("@today", Today)
+                command.Parameters.AddWithValue("@monthStart", New Date(Today.Year, Today.Month, 1))
                 command.ExecuteNonQuery()
             End Using
         End Using

@@ -99,8 +99,11 @@ End Module
 ''' Raises the events that the program's controls answer, as a user's key, mouse and click would.
 ''' </summary>
 Friend Module UserInput
-    Public Sub Paste(grid As DataGridView, text As String, row As Integer, column As Integer)
-        Clipboard.SetText(text)
+    ''' <summary>
+    ''' Ctrl+V on the grid with the lines on the clipboard, the current cell at row and column.
+    ''' </summary>
+    Public Sub Paste(grid As DataGridView, row As Integer, column As String, ParamArray lines As String())
+        Clipboard.SetText(String.Join(Environment.NewLine, lines))
         grid.CurrentCell = grid.Rows(row).Cells(column)
         Raise(grid, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.V))
     End Sub
@@ -115,6 +118,10 @@ Friend Module UserInput
 
     Public Function Rows(grid As DataGridView) As DataTable
         Return CType(grid.DataSource, DataTable)
+    End Function
+
+    Public Function Column(grid As DataGridView, name As String) As Object()
+        Return Rows(grid).AsEnumerable().Select(Function(r) r(name)).ToArray()
     End Function
 End Module
 
