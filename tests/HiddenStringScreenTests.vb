@@ -106,4 +106,12 @@ Public Class HiddenStringScreenTests
         OutboundScreen(-2).SaveButton.PerformClick()
         Assert.Equal("查询到有 出库数量 为负的行,请检查后再保存", Box.LastText)
     End Sub
+
+    <Fact>
+    Public Sub TheStockScreensLogTheirErrorsBesideTheProgram()
+        Dim log = Path.Combine(Application.StartupPath, "error.log")
+        File.Delete(log)
+        OpenScreen("PrintMenuItem")
+        Assert.Contains("隐藏字符串 1172278060", File.ReadAllText(log))
+    End Sub
 End Class
