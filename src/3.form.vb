@@ -184,10 +184,11 @@ Partial Public NotInheritable Class GridEditorForm
             RecordsGridView.DataSource = refreshedTable
             SaveButton.Visible = False
             MsgBox(ResourceStrings.GetString(1172287224))
-            ResumeLayout()
         Catch ex As Exception
             MsgBox(ex.Message)
             ErrorLogger.LogException(ex)
+        Finally
+            ResumeLayout()
         End Try
     End Sub
 

@@ -179,11 +179,11 @@ Partial Public NotInheritable Class ArchiveGridForm
             G_Other.DataSource = dt
             Cmd_Save.Visible = False
             MsgBox("保存成功")
-
-            Me.ResumeLayout()
         Catch ex As Exception
             MsgBox(ex.Message)
             ErrorLogger.LogException(ex)
+        Finally
+            Me.ResumeLayout()
         End Try
 
     End Sub

@@ -191,11 +191,11 @@ Partial Public NotInheritable Class OrderGridForm
             G_Solery.DataSource = dt
             Cmd_Save.Visible = False
             MsgBox("保存成功")
-
-            Me.ResumeLayout()
         Catch ex As Exception
             MsgBox(ex.Message)
             ErrorLogger.LogException(ex)
+        Finally
+            Me.ResumeLayout()
         End Try
 
     End Sub

@@ -234,6 +234,8 @@ Partial Public NotInheritable Class RecordEditForm
 
             ErrorLogger.LogException(ex)
 
+            Me.ResumeLayout()
+
         End Try
     End Sub
 

@@ -144,10 +144,11 @@ Partial Public NotInheritable Class RecordGridForm2
             ViewData.DataSource = dt1
             ColAmount.Visible = False
             MsgBox("已经保存数据")
-            ResumeLayout()
         Catch ex As Exception
             MsgBox(ex.Message)
             ErrorLogger.LogException(ex)
+        Finally
+            ResumeLayout()
         End Try
     End Sub
 

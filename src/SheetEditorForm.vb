@@ -192,10 +192,11 @@ Partial Public NotInheritable Class SheetEditorForm
             '-----------------------------------------------控件处理----------------------------------------------------------
             冻结.Visible = False
             MsgBox("保存成功!")
-            Me.ResumeLayout()
         Catch exp As Exception
             MsgBox(exp.Message)
             ErrorLogger.LogException(exp)
+        Finally
+            Me.ResumeLayout()
         End Try
     End Sub
     ''' <summary>

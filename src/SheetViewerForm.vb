@@ -209,10 +209,11 @@ Partial Public NotInheritable Class SheetViewerForm
             '-----------------------------------------------控件处理----------------------------------------------------------
             冻结.Visible = False
             MsgBox("保存成功!")
-            Me.ResumeLayout()
         Catch exp As Exception
             MsgBox(exp.Message)
             ErrorLogger.LogException(exp)
+        Finally
+            Me.ResumeLayout()
         End Try
     End Sub
     Private Sub 产品出库窗口_增加一行(sender As Object, e As EventArgs)

@@ -73,6 +73,8 @@ Public Class HiddenStringScreenTests
             CType(screen.Controls.Find(button, True).Single(), Button).PerformClick()
             Assert.Contains("隐藏字符串", Assert.Single(Box.Texts))
         Next
+        screen.Width += 80
+        Assert.Equal(screen.ClientSize.Width, Grid(screen).Width)
     End Sub
 
     <Theory, InlineData("BackupMenuItem", 1), InlineData("ExportMenuItem", 2)>
