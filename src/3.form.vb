@@ -57,6 +57,7 @@ Partial Public NotInheritable Class GridEditorForm
     ''' fresh. A missing folder stops the export without creating it.
     ''' </summary>
     Public Sub ExportGridToExcel()
+        Dim package As ExcelPackage = Nothing
         Try
             Dim userName As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString()
             Dim folderPath As String = ResourceStrings.GetString(1172278060) & userName & ResourceStrings.GetString(1172280973)
@@ -68,7 +69,7 @@ Partial Public NotInheritable Class GridEditorForm
             If excelFile.Exists Then
                 excelFile.Delete()
             End If
-            Dim package As New ExcelPackage(excelFile)
+            package = New ExcelPackage(excelFile)
             package.Workbook.Worksheets.Add(ResourceStrings.GetString(1172280609))
             Dim gridData As Object(,) = RecordGrid.ExportGridToArray(RecordsGridView, True)
             ' The array is zero-based and cells are one-based, so the last cell is UBound + 1. A 3
@@ -79,11 +80,12 @@ Partial Public NotInheritable Class GridEditorForm
             package.Workbook.Worksheets.Item(1).Cells.AutoFitColumns()
             package.Save()
             MsgBox(ResourceStrings.GetString(1172280638) & excelFile.FullName)
-            package.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message)
             ErrorLogger.LogException(ex)
+        Finally
+            package?.Dispose()
         End Try
     End Sub
 

@@ -34,6 +34,7 @@ Partial Public NotInheritable Class ArchiveGridForm
     End Sub
 
     Public Sub ExportArchiveToExcel()
+        Dim pck As OfficeOpenXml.ExcelPackage = Nothing
         Try
             Dim MdBase As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim ExcelFloder As String = ResourceStrings.GetString(1172278060) & MdBase & "\导出\"
@@ -54,7 +55,7 @@ Partial Public NotInheritable Class ArchiveGridForm
                 file.Delete()
             End If
 
-            Dim pck As ExcelPackage = New OfficeOpenXml.ExcelPackage(file)
+            pck = New OfficeOpenXml.ExcelPackage(file)
             pck.Workbook.Worksheets.Add(ResourceStrings.GetString(1172280609))
             ' 写入栏位名
             Dim objValue = RecordGrid.ExportGridToArray(Me.G_Other, True)
@@ -71,11 +72,12 @@ Partial Public NotInheritable Class ArchiveGridForm
 
             pck.Save()
             MsgBox(ResourceStrings.GetString(1172280638) & file.FullName)
-            pck.Dispose()
 
         Catch ex As Exception
             MsgBox(ex.Message)
             ErrorLogger.LogException(ex)
+        Finally
+            pck?.Dispose()
         End Try
     End Sub
 

@@ -28,6 +28,7 @@ Partial Public Class BatchUpdateForm
     End Sub
 
     Public Sub ExportToExcel()
+        Dim t As OfficeOpenXml.ExcelPackage = Nothing
         Try
             Dim tname As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim f固定前缀 As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172280973)
@@ -38,7 +39,7 @@ Partial Public Class BatchUpdateForm
             End If
             ' An earlier export with the same name is replaced.
             If i.Exists Then i.Delete()
-            Dim t As New OfficeOpenXml.ExcelPackage(i)
+            t = New OfficeOpenXml.ExcelPackage(i)
             t.Workbook.Worksheets.Add(ResourceStrings.GetString(1172280609))
             Dim ss2 = RecordGrid.ExportGridToArray(GetMainGrid, True)
             ' UBound + 1 turns the zero-based bounds into a row and column count.
@@ -46,10 +47,11 @@ Partial Public Class BatchUpdateForm
             t.Workbook.Worksheets(1).Cells.AutoFitColumns()
             t.Save()
             MsgBox(ResourceStrings.GetString(1172280638) & i.FullName)
-            t.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
             ErrorLogger.LogException(ex)
+        Finally
+            t?.Dispose()
         End Try
     End Sub
 

@@ -31,6 +31,7 @@ Partial Public Class DataEntryForm
     End Sub
 
     Public Sub ExportToExcel()
+        Dim t As OfficeOpenXml.ExcelPackage = Nothing
         Try
             Dim tname As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim f固定前缀 As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172280973)
@@ -41,7 +42,7 @@ Partial Public Class DataEntryForm
             End If
             ' A file with the same name is replaced, not added to.
             If i.Exists Then i.Delete()
-            Dim t As New OfficeOpenXml.ExcelPackage(i)
+            t = New OfficeOpenXml.ExcelPackage(i)
             t.Workbook.Worksheets.Add(ResourceStrings.GetString(1172280609))
             Dim ss2 = RecordGrid.ExportGridToArray(DataGridView1, True)
             ' The array is zero-based, so UBound + 1 gives its size: a 3 by 5 array fills rows 1
@@ -51,10 +52,11 @@ Partial Public Class DataEntryForm
             t.Workbook.Worksheets(1).Cells.AutoFitColumns()
             t.Save()
             MsgBox(ResourceStrings.GetString(1172280638) & i.FullName)
-            t.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
             ErrorLogger.LogException(ex)
+        Finally
+            t?.Dispose()
         End Try
     End Sub
 

@@ -30,6 +30,7 @@ Partial Public Class MainForm
     End Sub
 
     Public Sub ExportToExcel()
+        Dim excel As OfficeOpenXml.ExcelPackage = Nothing
         Try
             Dim databaseName = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim folder = ResourceStrings.GetString(1172278060) & databaseName & ResourceStrings.GetString(1172280973)
@@ -45,7 +46,7 @@ Partial Public Class MainForm
                 outputFile.Delete()
             End If
 
-            Dim excel As New OfficeOpenXml.ExcelPackage(outputFile)
+            excel = New OfficeOpenXml.ExcelPackage(outputFile)
             excel.Workbook.Worksheets.Add(ResourceStrings.GetString(1172280609))
             Dim data = ExportGridToArray(RecordsGridView, True)
             ' The array is zero-based and worksheet cells are one-based, so 11 by 8 elements
@@ -58,10 +59,11 @@ Partial Public Class MainForm
             excel.Workbook.Worksheets(1).Cells.AutoFitColumns()
             excel.Save()
             MsgBox(ResourceStrings.GetString(1172280638) & outputFile.FullName)
-            excel.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
             ErrorLogger.LogException(ex)
+        Finally
+            excel?.Dispose()
         End Try
     End Sub
 End Class

@@ -48,6 +48,7 @@ Partial Public NotInheritable Class RecordEditForm
     End Sub
 
     Public Sub ExportToExcelWithDate()
+        Dim ep As ExcelPackage = Nothing
         Try
 
             Dim db名称 As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
@@ -66,7 +67,7 @@ Partial Public NotInheritable Class RecordEditForm
                 导出文件.Delete()
             End If
 
-            Dim ep As New ExcelPackage(导出文件)
+            ep = New ExcelPackage(导出文件)
             ep.Workbook.Worksheets.Add("Sheet1")
 
             Dim data As Object(,) = RecordGrid.ExportGridToArray(GetDataGrid(), True)
@@ -84,12 +85,12 @@ Partial Public NotInheritable Class RecordEditForm
 
             MsgBox("成功生成最近导出文件：" + 导出文件.FullName)
 
-            ep.Dispose()
-
         Catch ex As Exception
             MsgBox(ex.Message)
 
             ErrorLogger.LogException(ex)
+        Finally
+            ep?.Dispose()
         End Try
     End Sub
 

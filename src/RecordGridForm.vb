@@ -58,6 +58,7 @@ Partial Public NotInheritable Class RecordGridForm
     End Sub
 
     Public Sub ExportToExcel()
+        Dim ep As ExcelPackage = Nothing
         Try
 
             Dim db名称 As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
@@ -76,7 +77,7 @@ Partial Public NotInheritable Class RecordGridForm
                 导出文件.Delete()
             End If
 
-            Dim ep As New ExcelPackage(导出文件)
+            ep = New ExcelPackage(导出文件)
             ep.Workbook.Worksheets.Add("Sheet1")
 
             Dim data As Object(,) = RecordGrid.ExportGridToArray(GetDataGrid(), True)
@@ -95,6 +96,8 @@ Partial Public NotInheritable Class RecordGridForm
             MsgBox(ex.Message)
 
             ErrorLogger.LogException(ex)
+        Finally
+            ep?.Dispose()
         End Try
     End Sub
 

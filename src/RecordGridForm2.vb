@@ -35,6 +35,7 @@ Partial Public NotInheritable Class RecordGridForm2
     End Sub
 
     Public Sub ExportToExcel()
+        Dim ep As ExcelPackage = Nothing
         Try
             Dim dbName As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString()
             Dim folder As String = DBUtil.GetDBPath & dbName & "/"
@@ -48,7 +49,7 @@ Partial Public NotInheritable Class RecordGridForm2
             If f.Exists Then
                 f.Delete()
             End If
-            Dim ep As ExcelPackage = New ExcelPackage(f)
+            ep = New ExcelPackage(f)
             ep.Workbook.Worksheets.Add("数据")
             Dim data As Object(,) = RecordGrid.ExportGridToArray(ViewData, True)
             ' The array is zero-based and EPPlus cells are one-based. A 3 x 5 array fills A1:E3.
@@ -58,10 +59,11 @@ Partial Public NotInheritable Class RecordGridForm2
             ep.Workbook.Worksheets(1).Cells.AutoFitColumns()
             ep.Save()
             MsgBox("导出数据到文档" & f.FullName)
-            ep.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
             ErrorLogger.LogException(ex)
+        Finally
+            ep?.Dispose()
         End Try
     End Sub
 

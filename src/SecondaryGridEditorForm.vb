@@ -35,10 +35,11 @@ Partial Public Class SecondaryGridEditorForm
     ''' &amp; "A/导出/".
     ''' </summary>
     Public Sub ExportToExcel()
+        Dim xls As OfficeOpenXml.ExcelPackage = Nothing
         Try
             Dim FolderName As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim FilePath As String = DBUtil.GetDBPath & FolderName & "/导出/"
-            Dim file As New System.IO.FileInfo(FilePath & txtOut.Text & Now.ToString(AppLsfs) & ".xls")
+            Dim file As New System.IO.FileInfo(FilePath & txtOut.Text & Now.ToString(AppLsfs) & ".xlsx")
 
             ' A missing export folder stops the export and is not created here.
             If Not System.IO.Directory.Exists(FilePath) = True Then
@@ -48,7 +49,7 @@ Partial Public Class SecondaryGridEditorForm
             ' Any existing file is removed first, so the package always starts empty instead of
             ' opening the old workbook.
             If file.Exists Then file.Delete()
-            Dim xls = New OfficeOpenXml.ExcelPackage(file)
+            xls = New OfficeOpenXml.ExcelPackage(file)
             xls.Workbook.Worksheets.Add("报表")
             Dim values(,) As Object = RecordGrid.ExportGridToArray(dgv, True)
             ' ExportGridToArray gives a zero-based array, so each UBound gets 1 for the one-based
@@ -59,12 +60,11 @@ Partial Public Class SecondaryGridEditorForm
             xls.Workbook.Worksheets(1).Cells.AutoFitColumns()
             xls.Save()
             MsgBox("导出文件成功: " & file.FullName)
-            xls.Dispose()
         Catch ex As Exception
             MsgBox(ex.Message)
             ErrorLogger.LogException(ex)
         Finally
-
+            xls?.Dispose()
         End Try
 
     End Sub

@@ -45,6 +45,7 @@ Partial Public NotInheritable Class SheetViewerForm
         End Try
     End Sub
     Public Sub ExportToExcelAlternate()
+        Dim myPackage As OfficeOpenXml.ExcelPackage = Nothing
         Try
             Dim strkcck As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim strdir As String = ResourceStrings.GetString(1172278060) + strkcck + "库存"
@@ -59,7 +60,7 @@ Partial Public NotInheritable Class SheetViewerForm
             If newFile.Exists Then
                 newFile.Delete()
             End If
-            Dim myPackage As New OfficeOpenXml.ExcelPackage(newFile)
+            myPackage = New OfficeOpenXml.ExcelPackage(newFile)
             myPackage.Workbook.Worksheets.Add(ResourceStrings.GetString(1172280609))
             Dim oary(,) As Object = RecordGrid.ExportGridToArray(DataGridView1, True)
             ' The array is zero-based and worksheet cells are one-based, hence the +1: UBound 4
@@ -71,10 +72,11 @@ Partial Public NotInheritable Class SheetViewerForm
             myPackage.Workbook.Worksheets(1).Cells.AutoFitColumns()
             myPackage.Save()
             MsgBox(ResourceStrings.GetString(1172280638) + newFile.FullName)
-            myPackage.Dispose()
         Catch exp As Exception
             MsgBox(exp.Message)
             ErrorLogger.LogException(exp)
+        Finally
+            myPackage?.Dispose()
         End Try
 
     End Sub

@@ -88,7 +88,7 @@ Public Class PartnerFormTests
         Rows(Grid(screen)).Rows(0)(table) = "甲"
         MouseDown(Grid(screen))
         Click(screen, "btnExport")
-        Using workbook As New ExcelPackage(New FileInfo(folder & Today.ToString("yyyy-MM-dd") & ".xls"))
+        Using workbook As New ExcelPackage(New FileInfo(folder & Today.ToString("yyyy-MM-dd") & ".xlsx"))
             Assert.Equal("甲", workbook.Workbook.Worksheets("报表").Cells(2, 2).Text)
         End Using
     End Sub
