@@ -8,10 +8,10 @@ Partial Public NotInheritable Class SheetEditorForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Shared, so every open instance of this form uses one adapter; whichever of LoadData or the
-    ''' add-row handler ran last decides the query and database the save writes to.
+    ''' Each open instance of this form has its own adapter; whichever of LoadData or the add-row
+    ''' handler ran last on it decides the query and database its save writes to.
     ''' </summary>
-    Private Shared da As SQLiteDataAdapter
+    Private da As SQLiteDataAdapter
     ''' <summary>
     ''' 表格内粘贴功能
     ''' </summary>
@@ -213,7 +213,7 @@ Partial Public NotInheritable Class SheetEditorForm
             Dim strDirectory As String = ResourceStrings.GetString(1172278060) + strKcck + ResourceStrings.GetString(1172278054)
             Dim strDatabasename As String = strDirectory + "\" + strKcck + ResourceStrings.GetString(1172278032)
             Dim strDataSource As String = "data source=" + strDatabasename + ".db"
-            ' Replaces the shared adapter, so a later save writes through this query and
+            ' Replaces this form's adapter, so a later save writes through this query and
             ' connection.
             da = New SQLiteDataAdapter(ResourceStrings.GetString(1172287586), strDataSource)
             Dim cb As New SQLiteCommandBuilder(da) '********************很重要的方法;

@@ -8,10 +8,10 @@ Partial Public NotInheritable Class SheetViewerForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Shared, so every open instance of this form uses one adapter; whichever of LoadData or the
-    ''' add-row handler ran last decides the query and database the save writes to.
+    ''' Each open instance of this form has its own adapter; whichever of LoadData or the add-row
+    ''' handler ran last on it decides the query and database its save writes to.
     ''' </summary>
-    Private Shared da As SQLiteDataAdapter
+    Private da As SQLiteDataAdapter
     ''' <summary>
     ''' 表格内粘贴功能
     ''' </summary>
@@ -150,9 +150,9 @@ Partial Public NotInheritable Class SheetViewerForm
                 End If
             Next
             For Each row As DataGridViewRow In DataGridView1.Rows
-                ' Checks every grid row, including rows without 序号; one negative quantity blocks
-                ' the whole save.
-                If row.Cells("出库数量").Value < 0 Then
+                ' Checks every grid row that has a quantity, including rows without 序号; one
+                ' negative quantity blocks the whole save.
+                If row.Cells("出库数量").Value IsNot DBNull.Value AndAlso row.Cells("出库数量").Value < 0 Then
                     MsgBox("查询到有 出库数量 为负的行,请检查后再保存")
                     Return
                 End If
@@ -182,7 +182,7 @@ Partial Public NotInheritable Class SheetViewerForm
             For Each row As DataRow In dt.Rows
                 If row.RowState <> DataRowState.Deleted Then
                     If Not row.IsNull("出库数量") Then
-                        row("失效期") = row("出库数量")
+                        row("价格") = row("单价") * row("出库数量")
                     End If
 
                 End If

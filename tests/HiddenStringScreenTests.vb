@@ -104,6 +104,14 @@ Public Class HiddenStringScreenTests
     End Sub
 
     <Fact>
+    Public Sub ABlankOutboundRowDoesNotStopTheChecks()
+        Dim screen = OutboundScreen(2)
+        Rows(screen.DataGridView1).Rows.Add()
+        screen.SaveButton.PerformClick()
+        Assert.Contains("隐藏字符串", Box.LastText)
+    End Sub
+
+    <Fact>
     Public Sub ANegativeOutboundQuantityIsRefused()
         OutboundScreen(-2).SaveButton.PerformClick()
         Assert.Equal("查询到有 出库数量 为负的行,请检查后再保存", Box.LastText)
