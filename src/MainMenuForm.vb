@@ -106,9 +106,9 @@ Public Class MainMenuForm
         If SheetEditorForm.IsDisposed = False Then SheetEditorForm.Close()
         If RecordEditForm.IsDisposed = False Then RecordEditForm.Close()
         If GridEditorForm.IsDisposed = False Then GridEditorForm.Close()
-        If GridEditorForm.IsDisposed = False Then GridEditorForm.Close()
+        If SheetViewerForm.IsDisposed = False Then SheetViewerForm.Close()
         If ArchiveGridForm.IsDisposed = False Then ArchiveGridForm.Close()
-        If ArchiveGridForm.IsDisposed = False Then ArchiveGridForm.Close()
+        If BatchUpdateForm.IsDisposed = False Then BatchUpdateForm.Close()
         If RecordGridForm2.IsDisposed = False Then RecordGridForm2.Close()
         If RecordGridForm.IsDisposed = False Then RecordGridForm.Close()
         Me.Hide()
@@ -300,6 +300,7 @@ Public Class MainMenuForm
                 Catch ex As Exception
                     mySQLiteTransaction.Rollback()
                     MessageBox.Show(String.Format("数据库操作失败！请确认日期数据是否能统一格式按照yyyy/MM/dd或yyyy-MM-dd或yyyy/MM/dd HH:mm:ss！{0}", ex.Message))
+                    Return
                 Finally
                     mySQLiteTransaction?.Dispose()
                 End Try

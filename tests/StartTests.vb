@@ -118,6 +118,15 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub ARollOverThatCannotWriteTheRowsReportsNoSuccess()
+        Dim archive = "data source=" & Keeper.Name & "/" & Keeper.Name & ".archive.db3"
+        Keeper.Execute(archive, "DROP TABLE archive; CREATE TABLE archive (id INTEGER PRIMARY KEY, label_inbound TEXT, label_outbound TEXT, label_expire TEXT, label_name TEXT, label_price REAL, label_stock REAL, label_introduction TEXT, label_keeper TEXT NOT NULL); INSERT INTO archive (label_outbound, label_name, label_keeper) VALUES ('2025-12-15', 'A', '甲');")
+        Menu.RolloverMenuItem.PerformClick()
+        Assert.StartsWith("数据库操作失败", Box.LastText)
+        Assert.DoesNotContain(Box.Texts, Function(text) text.StartsWith("归档完成"))
+    End Sub
+
+    <Fact>
     Public Sub TheRollOverOutsideDecemberChangesNothing()
         Dim archive = "data source=" & Keeper.Name & "/" & Keeper.Name & ".archive.db3"
         Keeper.Execute(archive, "INSERT INTO archive (label_outbound, label_name, label_introduction) VALUES ('2025-11-15', 'A', 'x')")
