@@ -84,7 +84,7 @@ Partial Public NotInheritable Class BatchUpdateForm
     Friend WithEvents dataGrid10 As System.Windows.Forms.DataGridView
     Friend WithEvents dataGrid11 As System.Windows.Forms.DataGridView
     Friend WithEvents dataGrid12 As System.Windows.Forms.DataGridView
-    ' The designer (InitializeComponent2) reaches the fields above through these pairs.
+    ' The designer (InitializeComponent) reaches the fields above through these pairs.
 
     Friend Function GetLayoutPanel() As System.Windows.Forms.TableLayoutPanel
         Return layoutPanel

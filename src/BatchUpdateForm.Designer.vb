@@ -5,9 +5,9 @@ Partial Public NotInheritable Class BatchUpdateForm
     Inherits System.Windows.Forms.Form
 
     Public Sub New()
-        InitializeComponent2()
-        AddHandler GetPrimaryButton().Click, AddressOf OnAboutClicked
-        AddHandler GetSecondaryButton().Click, AddressOf OnReloadClicked
+        InitializeComponent()
+        AddHandler GetPrimaryButton().Click, AddressOf OnReloadClicked
+        AddHandler GetSecondaryButton().Click, AddressOf OnExportClicked
         AddHandler GetActionButton().MouseDown, AddressOf OnMouseShowPanel
         AddHandler GetFooterLabel().Click, AddressOf RunFullUpdate
         AddHandler GetMainGrid().KeyDown, AddressOf PasteClipboardCells

@@ -46,7 +46,7 @@ Partial Public NotInheritable Class BatchUpdateForm
         GetFooterLabel().Visible = True
     End Sub
     '导出
-    Private Sub OnReloadClicked(sender As Object, e As EventArgs)
+    Private Sub OnExportClicked(sender As Object, e As EventArgs)
         Call ExportToExcel()
     End Sub
     '加载
@@ -85,7 +85,7 @@ Partial Public NotInheritable Class BatchUpdateForm
 
     End Sub
     '刷新数据
-    Private Sub OnAboutClicked(sender As Object, e As EventArgs)
+    Private Sub OnReloadClicked(sender As Object, e As EventArgs)
         Call LoadTableFromDatabase()
         MsgBox(ResourceStrings.GetString(1172285719))
     End Sub

@@ -68,14 +68,14 @@ Partial Public NotInheritable Class BatchUpdateForm
         For Each row As DataGridViewRow In GetMainGrid().Rows
             ' Only rows with a value in this column get a date. CalculateDifferences and
             ' SaveRecords use the same test, so all three act on the same rows.
-            If Not row.Cells(ResourceStrings.qh(1172280758)).Value Is DBNull.Value Then
+            If Not row.Cells(ResourceStrings.GetString(1172280758)).Value Is DBNull.Value Then
                 ' Any value earlier than the bound is kept as is. Only a value at or past the last
                 ' second of the month reaches the other branch, which writes 23:59:57 of that same
                 ' day.
                 If Date.Compare(selectedDate, monthEnd) < 0 Then
-                    row.Cells(ResourceStrings.qh(1172276704)).Value = selectedDate.ToString(ResourceStrings.qh(1172279175))
+                    row.Cells(ResourceStrings.GetString(1172276704)).Value = selectedDate.ToString(ResourceStrings.GetString(1172279175))
                 Else
-                    row.Cells(ResourceStrings.qh(1172276704)).Value = selectedDate.Date.AddDays(1).AddSeconds(-3).ToString(ResourceStrings.qh(1172279175))
+                    row.Cells(ResourceStrings.GetString(1172276704)).Value = selectedDate.Date.AddDays(1).AddSeconds(-3).ToString(ResourceStrings.GetString(1172279175))
                 End If
             End If
         Next
@@ -83,10 +83,10 @@ Partial Public NotInheritable Class BatchUpdateForm
 
     Public Sub CalculateDifferences()
         For Each row As DataGridViewRow In GetMainGrid().Rows
-            If Not row.Cells(ResourceStrings.qh(1172280758)).Value Is DBNull.Value Then
+            If Not row.Cells(ResourceStrings.GetString(1172280758)).Value Is DBNull.Value Then
                 ' This is a late-bound subtraction of the two cell objects. The result takes
                 ' whatever type the cell values support.
-                row.Cells(ResourceStrings.qh(1172280441)).Value = row.Cells(ResourceStrings.qh(1172280758)).Value - row.Cells(ResourceStrings.qh(1172280342)).Value
+                row.Cells(ResourceStrings.GetString(1172280441)).Value = row.Cells(ResourceStrings.GetString(1172280758)).Value - row.Cells(ResourceStrings.GetString(1172280342)).Value
             End If
         Next
     End Sub
@@ -98,12 +98,12 @@ Partial Public NotInheritable Class BatchUpdateForm
         ' A database must be selected in the other form, because its name is used for both the
         ' folder and the file name.
         Dim databaseName As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString()
-        Dim folderPath As String = ResourceStrings.qh(1172278060) & databaseName & ResourceStrings.qh(1172278054)
-        Dim filePath As String = folderPath & ResourceStrings.qh(1172278027) & databaseName & ResourceStrings.qh(1172278032)
-        Dim connectionString As String = ResourceStrings.qh(1172278141) & filePath & ResourceStrings.qh(1172278080)
+        Dim folderPath As String = ResourceStrings.GetString(1172278060) & databaseName & ResourceStrings.GetString(1172278054)
+        Dim filePath As String = folderPath & ResourceStrings.GetString(1172278027) & databaseName & ResourceStrings.GetString(1172278032)
+        Dim connectionString As String = ResourceStrings.GetString(1172278141) & filePath & ResourceStrings.GetString(1172278080)
         Using connection As New SQLiteConnection(connectionString)
             connection.Open()
-            adapter = New SQLiteDataAdapter(ResourceStrings.qh(1172280396), connection)
+            adapter = New SQLiteDataAdapter(ResourceStrings.GetString(1172280396), connection)
             ' The builder gives the adapter its insert command, which Update needs to write the
             ' added rows.
             Dim builder As New SQLiteCommandBuilder(adapter)
@@ -114,17 +114,17 @@ Partial Public NotInheritable Class BatchUpdateForm
             ' The grid must be bound to a DataTable, or this cast throws.
             Dim gridTable As DataTable = DirectCast(GetMainGrid().DataSource, DataTable)
             For Each sourceRow As DataRow In gridTable.Rows
-                If Not sourceRow(ResourceStrings.qh(1172280758)) Is DBNull.Value Then
+                If Not sourceRow(ResourceStrings.GetString(1172280758)) Is DBNull.Value Then
                     newRow = table.NewRow()
-                    newRow(ResourceStrings.qh(1172279037)) = sourceRow(ResourceStrings.qh(1172279037))
-                    newRow(ResourceStrings.qh(1172278537)) = sourceRow(ResourceStrings.qh(1172278537))
-                    newRow(ResourceStrings.qh(1172278625)) = sourceRow(ResourceStrings.qh(1172278625))
-                    newRow(ResourceStrings.qh(1172278599)) = sourceRow(ResourceStrings.qh(1172278599))
-                    newRow(ResourceStrings.qh(1172278997)) = sourceRow(ResourceStrings.qh(1172278997))
+                    newRow(ResourceStrings.GetString(1172279037)) = sourceRow(ResourceStrings.GetString(1172279037))
+                    newRow(ResourceStrings.GetString(1172278537)) = sourceRow(ResourceStrings.GetString(1172278537))
+                    newRow(ResourceStrings.GetString(1172278625)) = sourceRow(ResourceStrings.GetString(1172278625))
+                    newRow(ResourceStrings.GetString(1172278599)) = sourceRow(ResourceStrings.GetString(1172278599))
+                    newRow(ResourceStrings.GetString(1172278997)) = sourceRow(ResourceStrings.GetString(1172278997))
                     ' The date is parsed back from the cell text and stored as text in the same
                     ' format SetEntryDates writes.
-                    newRow(ResourceStrings.qh(1172280321)) = CDate(sourceRow(ResourceStrings.qh(1172276704))).ToString(ResourceStrings.qh(1172279175))
-                    newRow(ResourceStrings.qh(1172286273)) = sourceRow(ResourceStrings.qh(1172280441))
+                    newRow(ResourceStrings.GetString(1172280321)) = CDate(sourceRow(ResourceStrings.GetString(1172276704))).ToString(ResourceStrings.GetString(1172279175))
+                    newRow(ResourceStrings.GetString(1172286273)) = sourceRow(ResourceStrings.GetString(1172280441))
                     table.Rows.Add(newRow)
                 End If
             Next
@@ -135,10 +135,10 @@ Partial Public NotInheritable Class BatchUpdateForm
     Public Sub ClearInputs()
         For Each row As DataGridViewRow In GetMainGrid().Rows
             ' Clearing this column makes all later passes skip the row until it is filled again.
-            row.Cells(ResourceStrings.qh(1172280758)).Value = DBNull.Value
-            row.Cells(ResourceStrings.qh(1172276704)).Value = DBNull.Value
-            row.Cells(ResourceStrings.qh(1172280342)).Value = DBNull.Value
-            row.Cells(ResourceStrings.qh(1172280441)).Value = DBNull.Value
+            row.Cells(ResourceStrings.GetString(1172280758)).Value = DBNull.Value
+            row.Cells(ResourceStrings.GetString(1172276704)).Value = DBNull.Value
+            row.Cells(ResourceStrings.GetString(1172280342)).Value = DBNull.Value
+            row.Cells(ResourceStrings.GetString(1172280441)).Value = DBNull.Value
         Next
     End Sub
 
@@ -146,7 +146,7 @@ Partial Public NotInheritable Class BatchUpdateForm
         Dim markedCount As Integer = 0
         Dim table As DataTable
         For Each row As DataGridViewRow In GetMainGrid().Rows
-            If Not row.Cells(ResourceStrings.qh(1172286378)).Value Is DBNull.Value Then
+            If Not row.Cells(ResourceStrings.GetString(1172286378)).Value Is DBNull.Value Then
                 markedCount += 1
             End If
         Next
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class BatchUpdateForm
         If markedCount = GetMainGrid().Rows.Count Then
             table = DirectCast(GetMainGrid().DataSource, DataTable)
             For Each tableRow As DataRow In table.Rows
-                tableRow(ResourceStrings.qh(1172286378)) = DBNull.Value
+                tableRow(ResourceStrings.GetString(1172286378)) = DBNull.Value
             Next
             ' This uses the form's own adapter, which is disposed when the form closes.
             _dataAdapter.Update(table)

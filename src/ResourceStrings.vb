@@ -8,8 +8,4 @@ Public NotInheritable Class ResourceStrings
     Public Shared Function GetString(ByVal id As Integer) As String
         Throw New NotSupportedException("隐藏字符串 " & id & " 不在此版本中")
     End Function
-
-    Public Shared Function qh(ByVal id As Integer) As String
-        Return GetString(id)
-    End Function
 End Class
