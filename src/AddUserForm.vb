@@ -24,9 +24,9 @@ Partial Public Class AddUserForm
             MsgBox("请输入仓库管理员名称")
             Exit Sub
         End If
-        Dim userNames As String = ApplicationSettings.Settings.userNames
-        ApplicationSettings.Settings.userNames = If(userNames = String.Empty, FirstTextBox.Text, userNames & "," & FirstTextBox.Text)
-        ApplicationSettings.Settings.Save()
+        Dim userNames As String = My.Settings.userNames
+        My.Settings.userNames = If(userNames = String.Empty, FirstTextBox.Text, userNames & "," & FirstTextBox.Text)
+        My.Settings.Save()
         OnReturnClicked(sender, e)
     End Sub
 

@@ -42,8 +42,8 @@ Partial Public NotInheritable Class UserListForm
                 ' An empty list saves an empty string. Each item must be a String, or the loop
                 ' above throws.
                 Dim joinedNames As String = String.Join(ResourceStrings.GetString(1172284660), userNames)
-                ApplicationSettings.Settings.userNames = joinedNames
-                ApplicationSettings.Settings.Save()
+                My.Settings.userNames = joinedNames
+                My.Settings.Save()
                 MsgBox(ResourceStrings.GetString(1172291951))
             End If
         Catch ex As Exception

@@ -15,7 +15,7 @@ Public Class UserListForm
         If Me.Visible Then
             ' Runs on every show, so clearing first stops names repeating.
             Me.UserListBox.Items.Clear()
-            Dim userNames = ApplicationSettings.Settings.userNames
+            Dim userNames = My.Settings.userNames
             Dim names = userNames.Split(","c)
             For Each itemName In names
                 Me.UserListBox.Items.Add(itemName)

@@ -6,17 +6,17 @@ Public Class StartTests
     <Fact>
     Public Sub TheKeeperListShowsTheStoredKeepersEachTimeItShows()
         Dim start = AppHost.MainApp.GetUserListForm()
-        ApplicationSettings.Settings.userNames = "甲,乙"
+        My.Settings.userNames = "甲,乙"
         start.Show()
         start.Hide()
-        ApplicationSettings.Settings.userNames = "甲,乙,丙"
+        My.Settings.userNames = "甲,乙,丙"
         start.Show()
         Assert.Equal({"甲", "乙", "丙"}, start.UserListBox.Items.Cast(Of String).ToArray())
     End Sub
 
     <Fact>
     Public Sub AddingAKeeperStoresTheNameAndShowsTheListAgain()
-        ApplicationSettings.Settings.userNames = "甲"
+        My.Settings.userNames = "甲"
         Dim start = AppHost.MainApp.GetUserListForm()
         start.Show()
         start.BackButton.PerformClick()
@@ -24,7 +24,7 @@ Public Class StartTests
         Assert.False(start.Visible)
         add.FirstTextBox.Text = "乙"
         add.ConfirmButton.PerformClick()
-        Assert.Equal("甲,乙", ApplicationSettings.Settings.userNames)
+        Assert.Equal("甲,乙", My.Settings.userNames)
         Assert.False(add.Visible)
         Assert.True(start.Visible)
         Assert.Contains("乙", start.UserListBox.Items.Cast(Of String))
@@ -32,13 +32,13 @@ Public Class StartTests
 
     <Fact>
     Public Sub AnEmptyKeeperNameIsRefused()
-        ApplicationSettings.Settings.userNames = "甲"
+        My.Settings.userNames = "甲"
         AppHost.MainApp.GetUserListForm().Show()
         AppHost.MainApp.GetUserListForm().BackButton.PerformClick()
         Dim add = Application.OpenForms.OfType(Of AddUserForm).Single()
         add.ConfirmButton.PerformClick()
         Assert.Equal("请输入仓库管理员名称", Box.LastText)
-        Assert.Equal("甲", ApplicationSettings.Settings.userNames)
+        Assert.Equal("甲", My.Settings.userNames)
         Assert.True(add.Visible)
     End Sub
 
@@ -53,7 +53,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub LoggingInAndRemovingAKeeperStopAtTheHiddenStrings()
-        ApplicationSettings.Settings.userNames = Keeper.Name
+        My.Settings.userNames = Keeper.Name
         Dim start = AppHost.MainApp.GetUserListForm()
         Menu.Hide()
         start.Show()
@@ -63,7 +63,7 @@ Public Class StartTests
         Assert.False(Menu.Visible)
         start.ConfirmButton.PerformClick()
         Assert.Contains("1172284660", Box.LastText)
-        Assert.Equal(Keeper.Name, ApplicationSettings.Settings.userNames)
+        Assert.Equal(Keeper.Name, My.Settings.userNames)
     End Sub
 
     <Fact>
