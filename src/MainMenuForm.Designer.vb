@@ -25,25 +25,25 @@ Partial Class MainMenuForm
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainMenuForm))
         Me.MainMenu = New System.Windows.Forms.MenuStrip()
-        Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StaffMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EmployeesMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ViewMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ArchiveMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExportMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ImportMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SettingsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.BackupMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RestoreMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PrintMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ReportMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SearchMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.StatsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DetailsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.OptionsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PartnersMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SupplierMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.WarehouseMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ProductMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ProductInfoMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StockPreviewMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ConvertInboundMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PurchaseMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MonthlyPurchaseMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PurchaseDetailsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PurchaseReturnMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PurchaseHistoryMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.InboundExceptionMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OutboundExceptionMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MonthlyStatsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ProfileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AccountMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SalesDetailsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OutboundDetailsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LogoutMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TitleLabel = New System.Windows.Forms.Label()
         Me.TitleContextMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
@@ -59,7 +59,7 @@ Partial Class MainMenuForm
         '
         Me.LayoutPanel.SetColumnSpan(Me.MainMenu, 2)
         Me.MainMenu.Font = New System.Drawing.Font("微软雅黑", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.MainMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.ViewMenuItem, Me.SettingsMenuItem, Me.MonthlyStatsMenuItem, Me.ProfileMenuItem, Me.AccountMenuItem, Me.LogoutMenuItem})
+        Me.MainMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StaffMenuItem, Me.PartnersMenuItem, Me.ProductInfoMenuItem, Me.MonthlyStatsMenuItem, Me.SalesDetailsMenuItem, Me.OutboundDetailsMenuItem, Me.LogoutMenuItem})
         Me.MainMenu.Location = New System.Drawing.Point(0, 0)
         Me.MainMenu.Name = "MainMenu"
         Me.MainMenu.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
@@ -67,12 +67,12 @@ Partial Class MainMenuForm
         Me.MainMenu.TabIndex = 0
         Me.MainMenu.Text = "MainMenu"
         '
-        'FileMenuItem
+        'StaffMenuItem
         '
-        Me.FileMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EmployeesMenuItem})
-        Me.FileMenuItem.Name = "FileMenuItem"
-        Me.FileMenuItem.Size = New System.Drawing.Size(86, 25)
-        Me.FileMenuItem.Text = "人员管理"
+        Me.StaffMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EmployeesMenuItem})
+        Me.StaffMenuItem.Name = "StaffMenuItem"
+        Me.StaffMenuItem.Size = New System.Drawing.Size(86, 25)
+        Me.StaffMenuItem.Text = "人员管理"
         '
         'EmployeesMenuItem
         '
@@ -80,92 +80,92 @@ Partial Class MainMenuForm
         Me.EmployeesMenuItem.Size = New System.Drawing.Size(288, 26)
         Me.EmployeesMenuItem.Text = "员工及忠诚客户管理"
         '
-        'ViewMenuItem
+        'PartnersMenuItem
         '
-        Me.ViewMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ArchiveMenuItem, Me.ExportMenuItem, Me.ImportMenuItem})
-        Me.ViewMenuItem.Name = "ViewMenuItem"
-        Me.ViewMenuItem.Size = New System.Drawing.Size(86, 25)
-        Me.ViewMenuItem.Text = "往来信息"
+        Me.PartnersMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SupplierMenuItem, Me.WarehouseMenuItem, Me.ProductMenuItem})
+        Me.PartnersMenuItem.Name = "PartnersMenuItem"
+        Me.PartnersMenuItem.Size = New System.Drawing.Size(86, 25)
+        Me.PartnersMenuItem.Text = "往来信息"
         '
-        'ArchiveMenuItem
+        'SupplierMenuItem
         '
-        Me.ArchiveMenuItem.Name = "ArchiveMenuItem"
-        Me.ArchiveMenuItem.Size = New System.Drawing.Size(224, 26)
-        Me.ArchiveMenuItem.Text = "供应商基本资料"
+        Me.SupplierMenuItem.Name = "SupplierMenuItem"
+        Me.SupplierMenuItem.Size = New System.Drawing.Size(224, 26)
+        Me.SupplierMenuItem.Text = "供应商基本资料"
         '
-        'ExportMenuItem
+        'WarehouseMenuItem
         '
-        Me.ExportMenuItem.Name = "ExportMenuItem"
-        Me.ExportMenuItem.Size = New System.Drawing.Size(224, 26)
-        Me.ExportMenuItem.Text = "仓库基本资料"
+        Me.WarehouseMenuItem.Name = "WarehouseMenuItem"
+        Me.WarehouseMenuItem.Size = New System.Drawing.Size(224, 26)
+        Me.WarehouseMenuItem.Text = "仓库基本资料"
         '
-        'ImportMenuItem
+        'ProductMenuItem
         '
-        Me.ImportMenuItem.Name = "ImportMenuItem"
-        Me.ImportMenuItem.Size = New System.Drawing.Size(224, 26)
-        Me.ImportMenuItem.Text = "产品基本资料"
+        Me.ProductMenuItem.Name = "ProductMenuItem"
+        Me.ProductMenuItem.Size = New System.Drawing.Size(224, 26)
+        Me.ProductMenuItem.Text = "产品基本资料"
         '
-        'SettingsMenuItem
+        'ProductInfoMenuItem
         '
-        Me.SettingsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackupMenuItem, Me.RestoreMenuItem, Me.ToolsMenuItem})
-        Me.SettingsMenuItem.Name = "SettingsMenuItem"
-        Me.SettingsMenuItem.Size = New System.Drawing.Size(86, 25)
-        Me.SettingsMenuItem.Text = "产品信息"
+        Me.ProductInfoMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StockPreviewMenuItem, Me.ConvertInboundMenuItem, Me.PurchaseMenuItem})
+        Me.ProductInfoMenuItem.Name = "ProductInfoMenuItem"
+        Me.ProductInfoMenuItem.Size = New System.Drawing.Size(86, 25)
+        Me.ProductInfoMenuItem.Text = "产品信息"
         '
-        'BackupMenuItem
+        'StockPreviewMenuItem
         '
-        Me.BackupMenuItem.Name = "BackupMenuItem"
-        Me.BackupMenuItem.Size = New System.Drawing.Size(208, 26)
-        Me.BackupMenuItem.Text = "产品&库存量预览"
+        Me.StockPreviewMenuItem.Name = "StockPreviewMenuItem"
+        Me.StockPreviewMenuItem.Size = New System.Drawing.Size(208, 26)
+        Me.StockPreviewMenuItem.Text = "产品&库存量预览"
         '
-        'RestoreMenuItem
+        'ConvertInboundMenuItem
         '
-        Me.RestoreMenuItem.Name = "RestoreMenuItem"
-        Me.RestoreMenuItem.Size = New System.Drawing.Size(208, 26)
-        Me.RestoreMenuItem.Text = "转换入库"
+        Me.ConvertInboundMenuItem.Name = "ConvertInboundMenuItem"
+        Me.ConvertInboundMenuItem.Size = New System.Drawing.Size(208, 26)
+        Me.ConvertInboundMenuItem.Text = "转换入库"
         '
-        'ToolsMenuItem
+        'PurchaseMenuItem
         '
-        Me.ToolsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintMenuItem, Me.ReportMenuItem, Me.SearchMenuItem, Me.StatsMenuItem, Me.DetailsMenuItem, Me.OptionsMenuItem})
-        Me.ToolsMenuItem.Name = "ToolsMenuItem"
-        Me.ToolsMenuItem.Size = New System.Drawing.Size(208, 26)
-        Me.ToolsMenuItem.Text = "采购入库管理"
+        Me.PurchaseMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MonthlyPurchaseMenuItem, Me.PurchaseDetailsMenuItem, Me.PurchaseReturnMenuItem, Me.PurchaseHistoryMenuItem, Me.InboundExceptionMenuItem, Me.OutboundExceptionMenuItem})
+        Me.PurchaseMenuItem.Name = "PurchaseMenuItem"
+        Me.PurchaseMenuItem.Size = New System.Drawing.Size(208, 26)
+        Me.PurchaseMenuItem.Text = "采购入库管理"
         '
-        'PrintMenuItem
+        'MonthlyPurchaseMenuItem
         '
-        Me.PrintMenuItem.Name = "PrintMenuItem"
-        Me.PrintMenuItem.Size = New System.Drawing.Size(304, 26)
-        Me.PrintMenuItem.Text = "本月采购入库"
+        Me.MonthlyPurchaseMenuItem.Name = "MonthlyPurchaseMenuItem"
+        Me.MonthlyPurchaseMenuItem.Size = New System.Drawing.Size(304, 26)
+        Me.MonthlyPurchaseMenuItem.Text = "本月采购入库"
         '
-        'ReportMenuItem
+        'PurchaseDetailsMenuItem
         '
-        Me.ReportMenuItem.Name = "ReportMenuItem"
-        Me.ReportMenuItem.Size = New System.Drawing.Size(304, 26)
-        Me.ReportMenuItem.Text = "采购入库明细"
+        Me.PurchaseDetailsMenuItem.Name = "PurchaseDetailsMenuItem"
+        Me.PurchaseDetailsMenuItem.Size = New System.Drawing.Size(304, 26)
+        Me.PurchaseDetailsMenuItem.Text = "采购入库明细"
         '
-        'SearchMenuItem
+        'PurchaseReturnMenuItem
         '
-        Me.SearchMenuItem.Name = "SearchMenuItem"
-        Me.SearchMenuItem.Size = New System.Drawing.Size(304, 26)
-        Me.SearchMenuItem.Text = "采购售后及退货记录"
+        Me.PurchaseReturnMenuItem.Name = "PurchaseReturnMenuItem"
+        Me.PurchaseReturnMenuItem.Size = New System.Drawing.Size(304, 26)
+        Me.PurchaseReturnMenuItem.Text = "采购售后及退货记录"
         '
-        'StatsMenuItem
+        'PurchaseHistoryMenuItem
         '
-        Me.StatsMenuItem.Name = "StatsMenuItem"
-        Me.StatsMenuItem.Size = New System.Drawing.Size(304, 26)
-        Me.StatsMenuItem.Text = "采购及退货明细"
+        Me.PurchaseHistoryMenuItem.Name = "PurchaseHistoryMenuItem"
+        Me.PurchaseHistoryMenuItem.Size = New System.Drawing.Size(304, 26)
+        Me.PurchaseHistoryMenuItem.Text = "采购及退货明细"
         '
-        'DetailsMenuItem
+        'InboundExceptionMenuItem
         '
-        Me.DetailsMenuItem.Name = "DetailsMenuItem"
-        Me.DetailsMenuItem.Size = New System.Drawing.Size(304, 26)
-        Me.DetailsMenuItem.Text = "入库异常申请"
+        Me.InboundExceptionMenuItem.Name = "InboundExceptionMenuItem"
+        Me.InboundExceptionMenuItem.Size = New System.Drawing.Size(304, 26)
+        Me.InboundExceptionMenuItem.Text = "入库异常申请"
         '
-        'OptionsMenuItem
+        'OutboundExceptionMenuItem
         '
-        Me.OptionsMenuItem.Name = "OptionsMenuItem"
-        Me.OptionsMenuItem.Size = New System.Drawing.Size(304, 26)
-        Me.OptionsMenuItem.Text = "出库异常记录"
+        Me.OutboundExceptionMenuItem.Name = "OutboundExceptionMenuItem"
+        Me.OutboundExceptionMenuItem.Size = New System.Drawing.Size(304, 26)
+        Me.OutboundExceptionMenuItem.Text = "出库异常记录"
         '
         'MonthlyStatsMenuItem
         '
@@ -173,17 +173,17 @@ Partial Class MainMenuForm
         Me.MonthlyStatsMenuItem.Size = New System.Drawing.Size(134, 25)
         Me.MonthlyStatsMenuItem.Text = "本月统计"
         '
-        'ProfileMenuItem
+        'SalesDetailsMenuItem
         '
-        Me.ProfileMenuItem.Name = "ProfileMenuItem"
-        Me.ProfileMenuItem.Size = New System.Drawing.Size(169, 25)
-        Me.ProfileMenuItem.Text = "销售及退货明细"
+        Me.SalesDetailsMenuItem.Name = "SalesDetailsMenuItem"
+        Me.SalesDetailsMenuItem.Size = New System.Drawing.Size(169, 25)
+        Me.SalesDetailsMenuItem.Text = "销售及退货明细"
         '
-        'AccountMenuItem
+        'OutboundDetailsMenuItem
         '
-        Me.AccountMenuItem.Name = "AccountMenuItem"
-        Me.AccountMenuItem.Size = New System.Drawing.Size(86, 25)
-        Me.AccountMenuItem.Text = "出库明细"
+        Me.OutboundDetailsMenuItem.Name = "OutboundDetailsMenuItem"
+        Me.OutboundDetailsMenuItem.Size = New System.Drawing.Size(86, 25)
+        Me.OutboundDetailsMenuItem.Text = "出库明细"
         '
         'LogoutMenuItem
         '
@@ -270,25 +270,25 @@ Partial Class MainMenuForm
 
     End Sub
     Friend WithEvents MainMenu As System.Windows.Forms.MenuStrip
-    Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ViewMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SettingsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StaffMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PartnersMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProductInfoMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MonthlyStatsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ProfileMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AccountMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalesDetailsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OutboundDetailsMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EmployeesMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ArchiveMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExportMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ImportMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents BackupMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RestoreMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PrintMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ReportMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SearchMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents StatsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DetailsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents OptionsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SupplierMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WarehouseMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProductMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StockPreviewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConvertInboundMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MonthlyPurchaseMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseDetailsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseReturnMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PurchaseHistoryMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InboundExceptionMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OutboundExceptionMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TitleLabel As System.Windows.Forms.Label
     Friend WithEvents SubtitleLabel As System.Windows.Forms.Label
     Friend WithEvents LayoutPanel As System.Windows.Forms.TableLayoutPanel

@@ -15,52 +15,52 @@ Public Class MainMenuForm
         DataGridEditorForm.Show()
     End Sub
 
-    Private Sub 客户基本资料ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ArchiveMenuItem.Click
+    Private Sub 客户基本资料ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SupplierMenuItem.Click
         Me.Hide()
         SecondaryGridEditorForm.Show()
     End Sub
 
-    Private Sub 产品基本信息ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BackupMenuItem.Click
+    Private Sub 产品基本信息ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StockPreviewMenuItem.Click
         Me.Hide()
         MainForm.Show()
     End Sub
 
-    Private Sub 入库明细ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StatsMenuItem.Click
+    Private Sub 入库明细ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PurchaseHistoryMenuItem.Click
         Me.Hide()
         GridEditorForm.Show()
     End Sub
 
-    Private Sub 转换入库ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RestoreMenuItem.Click
+    Private Sub 转换入库ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ConvertInboundMenuItem.Click
         Me.Hide()
         DataEntryForm.Show()
     End Sub
 
-    Private Sub 销售明细ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ProfileMenuItem.Click
+    Private Sub 销售明细ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SalesDetailsMenuItem.Click
         Me.Hide()
         RecordGridForm2.Show()
     End Sub
 
-    Private Sub 仓库基本信息ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExportMenuItem.Click
+    Private Sub 仓库基本信息ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WarehouseMenuItem.Click
         Me.Hide()
         OrderGridForm.Show()
     End Sub
 
-    Private Sub 产品基本资料_Click(sender As Object, e As EventArgs) Handles ImportMenuItem.Click
+    Private Sub 产品基本资料_Click(sender As Object, e As EventArgs) Handles ProductMenuItem.Click
         Me.Hide()
         RecordGridForm.Show()
     End Sub
 
-    Private Sub 入库异常记录ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DetailsMenuItem.Click
+    Private Sub 入库异常记录ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InboundExceptionMenuItem.Click
         Me.Hide()
         ArchiveGridForm.Show()
     End Sub
 
-    Private Sub 出库异常记录ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OptionsMenuItem.Click
+    Private Sub 出库异常记录ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OutboundExceptionMenuItem.Click
         Me.Hide()
         ArchiveGridForm.Show()
     End Sub
 
-    Private Sub 出库明细ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AccountMenuItem.Click
+    Private Sub 出库明细ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OutboundDetailsMenuItem.Click
         Me.Hide()
         SheetViewerForm.Show()
     End Sub
@@ -70,17 +70,17 @@ Public Class MainMenuForm
         BatchUpdateForm.Show()
     End Sub
 
-    Private Sub 采购退货明细ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReportMenuItem.Click
+    Private Sub 采购退货明细ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PurchaseDetailsMenuItem.Click
         Me.Hide()
         RecordEditForm.Show()
     End Sub
 
-    Private Sub 采购明细ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintMenuItem.Click
+    Private Sub 采购明细ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MonthlyPurchaseMenuItem.Click
         Me.Hide()
         SheetEditorForm.Show()
     End Sub
 
-    Private Sub 采购退货明细ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SearchMenuItem.Click
+    Private Sub 采购退货明细ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PurchaseReturnMenuItem.Click
         Me.Hide()
         GridEditorForm.Show()
     End Sub

@@ -25,13 +25,13 @@ Public Class HiddenStringScreenTests
     End Function
 
     <Theory>
-    <InlineData("BackupMenuItem")>
-    <InlineData("SearchMenuItem")>
-    <InlineData("DetailsMenuItem")>
-    <InlineData("ExportMenuItem")>
-    <InlineData("RestoreMenuItem")>
-    <InlineData("PrintMenuItem")>
-    <InlineData("AccountMenuItem")>
+    <InlineData("StockPreviewMenuItem")>
+    <InlineData("PurchaseReturnMenuItem")>
+    <InlineData("InboundExceptionMenuItem")>
+    <InlineData("WarehouseMenuItem")>
+    <InlineData("ConvertInboundMenuItem")>
+    <InlineData("MonthlyPurchaseMenuItem")>
+    <InlineData("OutboundDetailsMenuItem")>
     Public Sub CtrlVPastesDownTheCurrentColumn(item As String)
         Dim screen = OpenScreen(item)
         Grid(screen).DataSource = Table({"a"}, {}, {}, {})
@@ -40,13 +40,13 @@ Public Class HiddenStringScreenTests
     End Sub
 
     <Theory>
-    <InlineData("BackupMenuItem")>
-    <InlineData("SearchMenuItem")>
-    <InlineData("DetailsMenuItem")>
-    <InlineData("ExportMenuItem")>
-    <InlineData("RestoreMenuItem")>
-    <InlineData("PrintMenuItem")>
-    <InlineData("AccountMenuItem")>
+    <InlineData("StockPreviewMenuItem")>
+    <InlineData("PurchaseReturnMenuItem")>
+    <InlineData("InboundExceptionMenuItem")>
+    <InlineData("WarehouseMenuItem")>
+    <InlineData("ConvertInboundMenuItem")>
+    <InlineData("MonthlyPurchaseMenuItem")>
+    <InlineData("OutboundDetailsMenuItem")>
     Public Sub MouseDownDropsBlankRowsOnlyWhenTwoOrMore(item As String)
         Dim screen = OpenScreen(item)
         Grid(screen).DataSource = Table({"a"}, {})
@@ -58,13 +58,13 @@ Public Class HiddenStringScreenTests
     End Sub
 
     <Theory>
-    <InlineData("BackupMenuItem", "SaveButton", "AddRowsButton", "ExportButton")>
-    <InlineData("SearchMenuItem", "SaveButton", "AddRowsButton", "ExportButton")>
-    <InlineData("DetailsMenuItem", "Cmd_Save", "Cmd_GAddOne", "Cmd_Export")>
-    <InlineData("ExportMenuItem", "Cmd_Save", "Cmd_GAddOne", "Cmd_Export")>
-    <InlineData("RestoreMenuItem", "SaveButton", "AddRowsButton", "ExportButton")>
-    <InlineData("PrintMenuItem", "SaveButton", "AddRowsButton", "ExportButton")>
-    <InlineData("AccountMenuItem", "SaveButton", "AddRowsButton", "ExportButton")>
+    <InlineData("StockPreviewMenuItem", "SaveButton", "AddRowsButton", "ExportButton")>
+    <InlineData("PurchaseReturnMenuItem", "SaveButton", "AddRowsButton", "ExportButton")>
+    <InlineData("InboundExceptionMenuItem", "Cmd_Save", "Cmd_GAddOne", "Cmd_Export")>
+    <InlineData("WarehouseMenuItem", "Cmd_Save", "Cmd_GAddOne", "Cmd_Export")>
+    <InlineData("ConvertInboundMenuItem", "SaveButton", "AddRowsButton", "ExportButton")>
+    <InlineData("MonthlyPurchaseMenuItem", "SaveButton", "AddRowsButton", "ExportButton")>
+    <InlineData("OutboundDetailsMenuItem", "SaveButton", "AddRowsButton", "ExportButton")>
     Public Sub LoadSaveAppendAndExportStopAtTheHiddenStrings(item As String, save As String, append As String, export As String)
         Dim screen = OpenScreen(item)
         Assert.Contains("隐藏字符串", Box.LastText)
@@ -77,7 +77,7 @@ Public Class HiddenStringScreenTests
         Assert.Equal(screen.ClientSize.Width, Grid(screen).Width)
     End Sub
 
-    <Theory, InlineData("BackupMenuItem", 1), InlineData("ExportMenuItem", 2)>
+    <Theory, InlineData("StockPreviewMenuItem", 1), InlineData("WarehouseMenuItem", 2)>
     Public Sub EndingACellEditStartsTheAutoFill(item As String, fills As Integer)
         Dim screen = OpenScreen(item)
         Grid(screen).DataSource = Table({"a"})
@@ -88,7 +88,7 @@ Public Class HiddenStringScreenTests
     End Sub
 
     Private Function OutboundScreen(quantity As Object) As SheetViewerForm
-        Dim screen = CType(OpenScreen("AccountMenuItem"), SheetViewerForm)
+        Dim screen = CType(OpenScreen("OutboundDetailsMenuItem"), SheetViewerForm)
         Dim rows As New DataTable
         rows.Columns.Add("序号", GetType(Integer))
         rows.Columns.Add("出库数量", GetType(Double))
@@ -121,7 +121,7 @@ Public Class HiddenStringScreenTests
     Public Sub TheStockScreensLogTheirErrorsBesideTheProgram()
         Dim log = Path.Combine(Application.StartupPath, "error.log")
         File.Delete(log)
-        OpenScreen("PrintMenuItem")
+        OpenScreen("MonthlyPurchaseMenuItem")
         Assert.Contains("隐藏字符串 1172278060", File.ReadAllText(log))
     End Sub
 End Class

@@ -14,7 +14,7 @@ Public Class PartnerFormTests
     ''' </summary>
     Private Function OpenScreen(table As String) As Form
         If table = "客户" Then Return Open(Of DataGridEditorForm)(Menu.EmployeesMenuItem)
-        Return Open(Of SecondaryGridEditorForm)(Menu.ArchiveMenuItem)
+        Return Open(Of SecondaryGridEditorForm)(Menu.SupplierMenuItem)
     End Function
 
     Private Shared Function Grid(screen As Form) As DataGridView

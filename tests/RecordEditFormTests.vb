@@ -10,7 +10,7 @@ Public Class RecordEditFormTests
 
     Public Sub New()
         Keeper.Execute(Keeper.LedgerFile, "INSERT INTO 标签打印 (编号, 发票号, 数量, 日期, 最后日期) VALUES ('A1', 'F1', 3, '2026-01-02', '2026-01-02')")
-        Screen = Open(Of RecordEditForm)(Menu.ReportMenuItem)
+        Screen = Open(Of RecordEditForm)(Menu.PurchaseDetailsMenuItem)
     End Sub
 
     Private ReadOnly Property Grid As DataGridView

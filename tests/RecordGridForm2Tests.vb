@@ -11,7 +11,7 @@ Public Class RecordGridForm2Tests
 
     Public Sub New()
         Keeper.Execute(SalesFile, "INSERT INTO 销售数据 (产品, 数量, 日期) VALUES ('茶', 2, @p0)", New Date(2026, 1, 2))
-        Screen = Open(Of RecordGridForm2)(Menu.ProfileMenuItem)
+        Screen = Open(Of RecordGridForm2)(Menu.SalesDetailsMenuItem)
     End Sub
 
     Private ReadOnly Property Grid As DataGridView

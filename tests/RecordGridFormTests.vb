@@ -10,7 +10,7 @@ Public Class RecordGridFormTests
 
     Public Sub New()
         Keeper.Execute(Keeper.LedgerFile, "INSERT INTO 标签打印 (编号, 单价, 数量) VALUES ('A1', 2.5, 3)")
-        Screen = Open(Of RecordGridForm)(Menu.ImportMenuItem)
+        Screen = Open(Of RecordGridForm)(Menu.ProductMenuItem)
     End Sub
 
     Private ReadOnly Property Grid As DataGridView

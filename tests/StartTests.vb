@@ -69,14 +69,14 @@ Public Class StartTests
     <Fact>
     Public Sub EachMenuItemOpensItsScreenAndClosingItShowsTheMenuAgain()
         Dim screens As New Dictionary(Of ToolStripMenuItem, Type) From {
-            {Menu.EmployeesMenuItem, GetType(DataGridEditorForm)}, {Menu.ArchiveMenuItem, GetType(SecondaryGridEditorForm)},
-            {Menu.ExportMenuItem, GetType(OrderGridForm)}, {Menu.ImportMenuItem, GetType(RecordGridForm)},
-            {Menu.BackupMenuItem, GetType(MainForm)}, {Menu.RestoreMenuItem, GetType(DataEntryForm)},
-            {Menu.PrintMenuItem, GetType(SheetEditorForm)}, {Menu.ReportMenuItem, GetType(RecordEditForm)},
-            {Menu.SearchMenuItem, GetType(GridEditorForm)}, {Menu.StatsMenuItem, GetType(GridEditorForm)},
-            {Menu.DetailsMenuItem, GetType(ArchiveGridForm)}, {Menu.OptionsMenuItem, GetType(ArchiveGridForm)},
-            {Menu.MonthlyStatsMenuItem, GetType(BatchUpdateForm)}, {Menu.ProfileMenuItem, GetType(RecordGridForm2)},
-            {Menu.AccountMenuItem, GetType(SheetViewerForm)}}
+            {Menu.EmployeesMenuItem, GetType(DataGridEditorForm)}, {Menu.SupplierMenuItem, GetType(SecondaryGridEditorForm)},
+            {Menu.WarehouseMenuItem, GetType(OrderGridForm)}, {Menu.ProductMenuItem, GetType(RecordGridForm)},
+            {Menu.StockPreviewMenuItem, GetType(MainForm)}, {Menu.ConvertInboundMenuItem, GetType(DataEntryForm)},
+            {Menu.MonthlyPurchaseMenuItem, GetType(SheetEditorForm)}, {Menu.PurchaseDetailsMenuItem, GetType(RecordEditForm)},
+            {Menu.PurchaseReturnMenuItem, GetType(GridEditorForm)}, {Menu.PurchaseHistoryMenuItem, GetType(GridEditorForm)},
+            {Menu.InboundExceptionMenuItem, GetType(ArchiveGridForm)}, {Menu.OutboundExceptionMenuItem, GetType(ArchiveGridForm)},
+            {Menu.MonthlyStatsMenuItem, GetType(BatchUpdateForm)}, {Menu.SalesDetailsMenuItem, GetType(RecordGridForm2)},
+            {Menu.OutboundDetailsMenuItem, GetType(SheetViewerForm)}}
         For Each pair In screens
             pair.Key.PerformClick()
             Dim screen = Application.OpenForms.Cast(Of Form).Single(Function(f) f.Visible AndAlso f IsNot Menu)
@@ -89,7 +89,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub LoggingOutClosesTheScreensAndShowsTheKeeperList()
-        Dim screen = Open(Of RecordGridForm2)(Menu.ProfileMenuItem)
+        Dim screen = Open(Of RecordGridForm2)(Menu.SalesDetailsMenuItem)
         Menu.LogoutMenuItem.PerformClick()
         Assert.True(screen.IsDisposed)
         Assert.False(Menu.Visible)
