@@ -145,88 +145,88 @@ Module RecordGrid
                     Dim builder As New System.Data.SQLite.SQLiteCommandBuilder(adapter)
                     Dim table As New DataTable
                     adapter.Fill(table)
-                    Dim ls As New List(Of LedgerEntry)
+                    Dim entries As New List(Of LedgerEntry)
                     For Each item As DataRow In table.Rows
-                        Dim dy As New LedgerEntry()
-                        dy.Id = item.Field(Of Long)("编号")
+                        Dim entry As New LedgerEntry()
+                        entry.Id = item.Field(Of Long)(每日库存列名.编号)
                         If item.IsNull(每日库存列名.商品名称) = False Then
-                            dy.Label = item.Field(Of String)(每日库存列名.商品名称)
+                            entry.商品名称 = item.Field(Of String)(每日库存列名.商品名称)
                         End If
                         If item.IsNull(每日库存列名.最后日期) = False Then
-                            dy.DueDate = item.Field(Of DateTime)(每日库存列名.最后日期)
+                            entry.最后日期 = item.Field(Of DateTime)(每日库存列名.最后日期)
                         End If
                         If item.IsNull(每日库存列名.上次库存数量) = False Then
-                            dy.Rate = item.Field(Of Double)(每日库存列名.上次库存数量)
+                            entry.上次库存数量 = item.Field(Of Double)(每日库存列名.上次库存数量)
                         End If
                         If item.IsNull(每日库存列名.上次库存单位) = False Then
-                            dy.Quantity = item.Field(Of Double)(每日库存列名.上次库存单位)
+                            entry.上次库存单位 = item.Field(Of Double)(每日库存列名.上次库存单位)
                         End If
                         If item.IsNull(每日库存列名.上次库存整件) = False Then
-                            dy.Cost = item.Field(Of Double)(每日库存列名.上次库存整件)
+                            entry.上次库存整件 = item.Field(Of Double)(每日库存列名.上次库存整件)
                         End If
                         If item.IsNull(每日库存列名.上次库存零散) = False Then
-                            dy.Charge = item.Field(Of Double)(每日库存列名.上次库存零散)
+                            entry.上次库存零散 = item.Field(Of Double)(每日库存列名.上次库存零散)
                         End If
                         If item.IsNull(每日库存列名.本次入库数量) = False Then
-                            dy.Discount = item.Field(Of Double)(每日库存列名.本次入库数量)
+                            entry.本次入库数量 = item.Field(Of Double)(每日库存列名.本次入库数量)
                         End If
                         If item.IsNull(每日库存列名.本次入库整件) = False Then
-                            dy.Tax = item.Field(Of Double)(每日库存列名.本次入库整件)
+                            entry.本次入库整件 = item.Field(Of Double)(每日库存列名.本次入库整件)
                         End If
                         If item.IsNull(每日库存列名.本次入库零散) = False Then
-                            dy.Fee = item.Field(Of Double)(每日库存列名.本次入库零散)
+                            entry.本次入库零散 = item.Field(Of Double)(每日库存列名.本次入库零散)
                         End If
                         If item.IsNull(每日库存列名.本次出库数量) = False Then
-                            dy.Surcharge = item.Field(Of Double)(每日库存列名.本次出库数量)
+                            entry.本次出库数量 = item.Field(Of Double)(每日库存列名.本次出库数量)
                         End If
                         If item.IsNull(每日库存列名.本次出库整件) = False Then
-                            dy.Adjustment = item.Field(Of Double)(每日库存列名.本次出库整件)
+                            entry.本次出库整件 = item.Field(Of Double)(每日库存列名.本次出库整件)
                         End If
                         If item.IsNull(每日库存列名.本次出库零散) = False Then
-                            dy.Deposit = item.Field(Of Double)(每日库存列名.本次出库零散)
+                            entry.本次出库零散 = item.Field(Of Double)(每日库存列名.本次出库零散)
                         End If
                         If item.IsNull(每日库存列名.本次录入库存数量) = False Then
-                            dy.Withdrawal = item.Field(Of Double)(每日库存列名.本次录入库存数量)
+                            entry.本次录入库存数量 = item.Field(Of Double)(每日库存列名.本次录入库存数量)
                         End If
                         If item.IsNull(每日库存列名.本次录入库存整件) = False Then
-                            dy.Reserve = item.Field(Of Double)(每日库存列名.本次录入库存整件)
+                            entry.本次录入库存整件 = item.Field(Of Double)(每日库存列名.本次录入库存整件)
                         End If
                         If item.IsNull(每日库存列名.本次录入库存零散) = False Then
-                            dy.Premium = item.Field(Of Double)(每日库存列名.本次录入库存零散)
+                            entry.本次录入库存零散 = item.Field(Of Double)(每日库存列名.本次录入库存零散)
                         End If
                         If item.IsNull(每日库存列名.本次报损) = False Then
-                            dy.Penalty = item.Field(Of Double)(每日库存列名.本次报损)
+                            entry.本次报损 = item.Field(Of Double)(每日库存列名.本次报损)
                         End If
-                        ls.Add(dy)
+                        entries.Add(entry)
                     Next
 
                     ' This order is what makes "earlier" mean earlier date, with Id breaking ties
                     ' on the same date. Rows with no date sort first, and their comparisons come
                     ' out false, so they neither add to nor take from other rows' sums.
-                    Dim ls2 As List(Of LedgerEntry) = ls.OrderBy(Function(a) a.DueDate).ThenBy(Function(a) a.Id).ToList
-                    For Each item As LedgerEntry In ls2
+                    Dim sorted As List(Of LedgerEntry) = entries.OrderBy(Function(a) a.最后日期).ThenBy(Function(a) a.Id).ToList
+                    For Each item As LedgerEntry In sorted
                         ' Each entry's opening balance is the first same-product entry's stored
-                        ' Rate, plus the Quantity, Cost, Charge and Discount of every earlier
-                        ' entry, minus their Tax through Premium. The first entry is left
-                        ' unchanged, so its stored Rate seeds the whole chain.
-                        Dim num As Double = ls2.Where(Function(a) a.Label = item.Label).Select(Function(a) a.Rate).FirstOrDefault.GetValueOrDefault
-                        Dim num2 As Double = ls2.Where(Function(a) a.Label = item.Label AndAlso ((a.DueDate < item.DueDate) OrElse (a.DueDate = item.DueDate AndAlso a.Id < item.Id))).Sum(Function(a) a.Quantity.GetValueOrDefault + a.Cost.GetValueOrDefault + a.Charge.GetValueOrDefault + a.Discount.GetValueOrDefault)
-                        Dim num3 As Double = ls2.Where(Function(a) a.Label = item.Label AndAlso ((a.DueDate < item.DueDate) OrElse (a.DueDate = item.DueDate AndAlso a.Id < item.Id))).Sum(Function(a) a.Tax.GetValueOrDefault + a.Fee.GetValueOrDefault + a.Surcharge.GetValueOrDefault + a.Adjustment.GetValueOrDefault + a.Deposit.GetValueOrDefault + a.Withdrawal.GetValueOrDefault + a.Reserve.GetValueOrDefault + a.Premium.GetValueOrDefault)
-                        item.Rate = num + num2 - num3
-                        Dim num4 As Double = ls2.Where(Function(a) a.Id = item.Id).Sum(Function(a) a.Quantity.GetValueOrDefault + a.Cost.GetValueOrDefault + a.Charge.GetValueOrDefault + a.Discount.GetValueOrDefault)
-                        Dim num5 As Double = ls2.Where(Function(a) a.Id = item.Id).Sum(Function(a) a.Tax.GetValueOrDefault + a.Fee.GetValueOrDefault + a.Surcharge.GetValueOrDefault + a.Adjustment.GetValueOrDefault + a.Deposit.GetValueOrDefault + a.Withdrawal.GetValueOrDefault + a.Reserve.GetValueOrDefault + a.Premium.GetValueOrDefault)
-                        ' Penalty holds the closing balance: opening plus this entry's four added
-                        ' fields minus its eight subtracted fields. Example: first row Rate 10,
-                        ' added 5, subtracted 2 gives Penalty 13, and the next row's Rate becomes
-                        ' 10 + 5 - 2 = 13.
-                        item.Penalty = item.Rate + num4 - num5
+                        ' 上次库存数量, plus the 上次库存单位 through 本次入库数量 of every earlier
+                        ' entry, minus their 本次入库整件 through 本次录入库存零散. The first entry
+                        ' is left unchanged, so its stored 上次库存数量 seeds the whole chain.
+                        Dim opening As Double = sorted.Where(Function(a) a.商品名称 = item.商品名称).Select(Function(a) a.上次库存数量).FirstOrDefault.GetValueOrDefault
+                        Dim addedBefore As Double = sorted.Where(Function(a) a.商品名称 = item.商品名称 AndAlso ((a.最后日期 < item.最后日期) OrElse (a.最后日期 = item.最后日期 AndAlso a.Id < item.Id))).Sum(Function(a) a.上次库存单位.GetValueOrDefault + a.上次库存整件.GetValueOrDefault + a.上次库存零散.GetValueOrDefault + a.本次入库数量.GetValueOrDefault)
+                        Dim removedBefore As Double = sorted.Where(Function(a) a.商品名称 = item.商品名称 AndAlso ((a.最后日期 < item.最后日期) OrElse (a.最后日期 = item.最后日期 AndAlso a.Id < item.Id))).Sum(Function(a) a.本次入库整件.GetValueOrDefault + a.本次入库零散.GetValueOrDefault + a.本次出库数量.GetValueOrDefault + a.本次出库整件.GetValueOrDefault + a.本次出库零散.GetValueOrDefault + a.本次录入库存数量.GetValueOrDefault + a.本次录入库存整件.GetValueOrDefault + a.本次录入库存零散.GetValueOrDefault)
+                        item.上次库存数量 = opening + addedBefore - removedBefore
+                        Dim addedHere As Double = sorted.Where(Function(a) a.Id = item.Id).Sum(Function(a) a.上次库存单位.GetValueOrDefault + a.上次库存整件.GetValueOrDefault + a.上次库存零散.GetValueOrDefault + a.本次入库数量.GetValueOrDefault)
+                        Dim removedHere As Double = sorted.Where(Function(a) a.Id = item.Id).Sum(Function(a) a.本次入库整件.GetValueOrDefault + a.本次入库零散.GetValueOrDefault + a.本次出库数量.GetValueOrDefault + a.本次出库整件.GetValueOrDefault + a.本次出库零散.GetValueOrDefault + a.本次录入库存数量.GetValueOrDefault + a.本次录入库存整件.GetValueOrDefault + a.本次录入库存零散.GetValueOrDefault)
+                        ' 本次报损 holds the closing balance: opening plus this entry's four added
+                        ' fields minus its eight subtracted fields. Example: first row 上次库存数量
+                        ' 10, added 5, subtracted 2 gives 本次报损 13, and the next row's
+                        ' 上次库存数量 becomes 10 + 5 - 2 = 13.
+                        item.本次报损 = item.上次库存数量 + addedHere - removedHere
                     Next
                     ' Rows.Find needs a primary key on the DataTable; without this line it throws.
                     table.PrimaryKey = New DataColumn() {table.Columns(每日库存列名.编号)}
-                    For Each item As LedgerEntry In ls2
+                    For Each item As LedgerEntry In sorted
                         Dim row As DataRow = table.Rows.Find(item.Id)
-                        row(每日库存列名.上次库存数量) = item.Rate
-                        row(每日库存列名.本次报损) = item.Penalty
+                        row(每日库存列名.上次库存数量) = item.上次库存数量
+                        row(每日库存列名.本次报损) = item.本次报损
                     Next
                     ' The command builder generates the UPDATE statements from the select. Only
                     ' the two recalculated columns were changed.
@@ -306,22 +306,22 @@ Module RecordGrid
 
     Public Class LedgerEntry
         Public Property Id As Long
-        Public Property Label As String
-        Public Property DueDate As Date?
-        Public Property Rate As Double?
-        Public Property Quantity As Double?
-        Public Property Cost As Double?
-        Public Property Charge As Double?
-        Public Property Discount As Double?
-        Public Property Tax As Double?
-        Public Property Fee As Double?
-        Public Property Surcharge As Double?
-        Public Property Adjustment As Double?
-        Public Property Deposit As Double?
-        Public Property Withdrawal As Double?
-        Public Property Reserve As Double?
-        Public Property Premium As Double?
-        Public Property Penalty As Double?
+        Public Property 商品名称 As String
+        Public Property 最后日期 As Date?
+        Public Property 上次库存数量 As Double?
+        Public Property 上次库存单位 As Double?
+        Public Property 上次库存整件 As Double?
+        Public Property 上次库存零散 As Double?
+        Public Property 本次入库数量 As Double?
+        Public Property 本次入库整件 As Double?
+        Public Property 本次入库零散 As Double?
+        Public Property 本次出库数量 As Double?
+        Public Property 本次出库整件 As Double?
+        Public Property 本次出库零散 As Double?
+        Public Property 本次录入库存数量 As Double?
+        Public Property 本次录入库存整件 As Double?
+        Public Property 本次录入库存零散 As Double?
+        Public Property 本次报损 As Double?
     End Class
 
     Public Class NamedItem
