@@ -12,7 +12,7 @@ Partial Public Class DataGridEditorForm
                     Dim RowIndex As Integer = dgv.CurrentCell.RowIndex
                     Dim ColumnIndex = dgv.CurrentCell.ColumnIndex
                     For i As Integer = 0 To Rows.Length - 1
-                        Dim Cells() As String = Rows(i).Split({Chr(Keys.Tab)})
+                        Dim Cells() As String = Rows(i).Split({ControlChars.Tab})
                         If RowIndex + i < dgv.RowCount And ColumnIndex < dgv.ColumnCount Then
                             dgv.Rows(RowIndex + i).Cells(ColumnIndex).Value = Cells(0)
                         End If

@@ -16,7 +16,7 @@ Partial Public Class MainForm
                     Dim columnIndex = RecordsGridView.CurrentCell.ColumnIndex
                     For i = 0 To lines.Length - 1
                         '制表符
-                        Dim fields = lines(i).Split(New Char() {ChrW(9)})
+                        Dim fields = lines(i).Split(New Char() {ControlChars.Tab})
                         If rowIndex + i < RecordsGridView.RowCount And columnIndex < RecordsGridView.ColumnCount Then
                             RecordsGridView.Rows.Item(rowIndex + i).Cells.Item(columnIndex).Value = fields(0)
                         End If

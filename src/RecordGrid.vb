@@ -40,8 +40,7 @@ Module RecordGrid
         ' If filename is rooted, Path.Combine ignores directoryName.
         Dim fileFullName As String = IO.Path.Combine(directoryName, filename)
         ' File.Exists returns False rather than throwing for bad paths or denied access.
-        Dim us As Boolean = IO.File.Exists(fileFullName)
-        Return us
+        Return IO.File.Exists(fileFullName)
     End Function
 
     ''' <summary>

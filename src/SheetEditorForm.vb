@@ -71,7 +71,7 @@ Partial Public NotInheritable Class SheetEditorForm
             ' and 12 fill rows 1 to 5 and columns 1 to 13.
             myPackage.Workbook.Worksheets(1).Cells(1, 1, UBound(oary, 1) + 1, UBound(oary, 2) + 1).Value = oary
             ' Column 8 gets the date format over every written row.
-            myPackage.Workbook.Worksheets(1).Cells(1, 8, UBound(oary, 1) + 1, 8).Style.Numberformat.Format = "yyyy-MM-dd"
+            myPackage.Workbook.Worksheets(1).Cells(1, 8, UBound(oary, 1) + 1, 8).Style.Numberformat.Format = AppLsfs
             ' Runs after values and formats are set, so widths fit the formatted text.
             myPackage.Workbook.Worksheets(1).Cells.AutoFitColumns()
             myPackage.Save()
@@ -177,7 +177,7 @@ Partial Public NotInheritable Class SheetEditorForm
                     If Not row.IsNull(ResourceStrings.GetString(1172280321)) Then
                         ' Rewrites each date through the yyyy-MM-dd form, dropping any time part
                         ' before the write.
-                        row(ResourceStrings.GetString(1172280321)) = CType(row(ResourceStrings.GetString(1172280321)), Date).ToString("yyyy-MM-dd")
+                        row(ResourceStrings.GetString(1172280321)) = CType(row(ResourceStrings.GetString(1172280321)), Date).ToString(AppLsfs)
                     End If
 
                 End If

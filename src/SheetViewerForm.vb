@@ -68,7 +68,7 @@ Partial Public NotInheritable Class SheetViewerForm
             myPackage.Workbook.Worksheets(1).Cells(1, 1, UBound(oary, 1) + 1, UBound(oary, 2) + 1).Value = oary
             ' Column 9 gets the date format here, one column further right than in the stock-in
             ' export.
-            myPackage.Workbook.Worksheets(1).Cells(1, 9, UBound(oary, 1) + 1, 9).Style.Numberformat.Format = "yyyy-MM-dd"
+            myPackage.Workbook.Worksheets(1).Cells(1, 9, UBound(oary, 1) + 1, 9).Style.Numberformat.Format = AppLsfs
             myPackage.Workbook.Worksheets(1).Cells.AutoFitColumns()
             myPackage.Save()
             MsgBox(ResourceStrings.GetString(1172280638) + newFile.FullName)
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class SheetViewerForm
                     If Not row.IsNull(ResourceStrings.GetString(1172280321)) Then
                         ' Rewrites each date through the yyyy-MM-dd form, dropping any time part
                         ' before the write.
-                        row(ResourceStrings.GetString(1172280321)) = CType(row(ResourceStrings.GetString(1172280321)), Date).ToString("yyyy-MM-dd")
+                        row(ResourceStrings.GetString(1172280321)) = CType(row(ResourceStrings.GetString(1172280321)), Date).ToString(AppLsfs)
                     End If
 
                 End If
