@@ -5,19 +5,19 @@ Partial Public Class BatchUpdateForm
     Public Sub PasteClipboardCells(sender As Object, e As KeyEventArgs)
         Try
             If e.Control AndAlso e.KeyCode = Keys.V Then
-                Dim i As String = Clipboard.GetText()
-                If Not String.IsNullOrEmpty(i) Then
-                    Dim rows As String() = i.Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
+                Dim clipboardText As String = Clipboard.GetText()
+                If Not String.IsNullOrEmpty(clipboardText) Then
+                    Dim rows As String() = clipboardText.Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
                     ' Same rules as the DataEntryForm paste: blank lines are dropped, lines past
                     ' the last row are skipped, and only each line's first field is written.
                     Dim currentRow As Integer = GetMainGrid.CurrentCell.RowIndex
                     Dim currentCol As Integer = GetMainGrid.CurrentCell.ColumnIndex
-                    For i2 As Integer = 0 To rows.Length - 1
-                        Dim cells As String() = rows(i2).Split(New Char() {vbTab})
-                        If (currentRow + i2) < GetMainGrid.RowCount And currentCol < GetMainGrid.ColumnCount Then
-                            GetMainGrid.Rows(currentRow + i2).Cells(currentCol).Value = cells(0)
+                    For lineIndex As Integer = 0 To rows.Length - 1
+                        Dim cells As String() = rows(lineIndex).Split(New Char() {vbTab})
+                        If (currentRow + lineIndex) < GetMainGrid.RowCount And currentCol < GetMainGrid.ColumnCount Then
+                            GetMainGrid.Rows(currentRow + lineIndex).Cells(currentCol).Value = cells(0)
                         End If
-                    Next i2
+                    Next lineIndex
                 End If
             End If
         Catch ex As Exception
@@ -28,40 +28,40 @@ Partial Public Class BatchUpdateForm
     End Sub
 
     Public Sub ExportToExcel()
-        Dim t As OfficeOpenXml.ExcelPackage = Nothing
+        Dim package As OfficeOpenXml.ExcelPackage = Nothing
         Try
             Dim tname As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim f固定前缀 As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172280973)
-            Dim i As New System.IO.FileInfo(f固定前缀 & ResourceStrings.GetString(1172278234) & GetTitleLabel.Text & Now.ToString(ResourceStrings.GetString(1172281058)) & ResourceStrings.GetString(1172281036))
+            Dim excelFile As New System.IO.FileInfo(f固定前缀 & ResourceStrings.GetString(1172278234) & GetTitleLabel.Text & Now.ToString(ResourceStrings.GetString(1172281058)) & ResourceStrings.GetString(1172281036))
             If Not IO.Directory.Exists(f固定前缀) Then
                 MsgBox(ResourceStrings.GetString(1172281048) & f固定前缀)
                 Exit Sub
             End If
             ' An earlier export with the same name is replaced.
-            If i.Exists Then i.Delete()
-            t = New OfficeOpenXml.ExcelPackage(i)
-            t.Workbook.Worksheets.Add(ResourceStrings.GetString(1172280609))
-            Dim ss2 = RecordGrid.ExportGridToArray(GetMainGrid, True)
+            If excelFile.Exists Then excelFile.Delete()
+            package = New OfficeOpenXml.ExcelPackage(excelFile)
+            package.Workbook.Worksheets.Add(ResourceStrings.GetString(1172280609))
+            Dim gridData = RecordGrid.ExportGridToArray(GetMainGrid, True)
             ' UBound + 1 turns the zero-based bounds into a row and column count.
-            t.Workbook.Worksheets(1).Cells(1, 1, UBound(ss2, 1) + 1, UBound(ss2, 2) + 1).Value = ss2
-            t.Workbook.Worksheets(1).Cells.AutoFitColumns()
-            t.Save()
-            MsgBox(ResourceStrings.GetString(1172280638) & i.FullName)
+            package.Workbook.Worksheets(1).Cells(1, 1, UBound(gridData, 1) + 1, UBound(gridData, 2) + 1).Value = gridData
+            package.Workbook.Worksheets(1).Cells.AutoFitColumns()
+            package.Save()
+            MsgBox(ResourceStrings.GetString(1172280638) & excelFile.FullName)
         Catch ex As Exception
             MsgBox(ex.Message)
             ErrorLogger.LogException(ex)
         Finally
-            t?.Dispose()
+            package?.Dispose()
         End Try
     End Sub
 
     Public Sub LoadTableFromDatabase()
         Try
             Dim tname As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
-            Dim sqlF0_db As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172278054)
-            Dim conString As String = sqlF0_db & ResourceStrings.GetString(1172278027) & tname & ResourceStrings.GetString(1172278032)
-            Dim sqlString As String = ResourceStrings.GetString(1172278141) & conString & ResourceStrings.GetString(1172278080)
-            _dataAdapter = New SQLiteDataAdapter(ResourceStrings.GetString(1172280577), sqlString)
+            Dim folderPath As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172278054)
+            Dim databasePath As String = folderPath & ResourceStrings.GetString(1172278027) & tname & ResourceStrings.GetString(1172278032)
+            Dim connectionString As String = ResourceStrings.GetString(1172278141) & databasePath & ResourceStrings.GetString(1172278080)
+            _dataAdapter = New SQLiteDataAdapter(ResourceStrings.GetString(1172280577), connectionString)
             ' Creating the builder attaches generated insert, update and delete commands to
             ' _dataAdapter, which RunFullUpdate needs for its Update call.
             Dim builder As New SQLiteCommandBuilder(_dataAdapter)
@@ -96,11 +96,11 @@ Partial Public Class BatchUpdateForm
             _dataAdapter.Update(t)
             GetFooterLabel().Visible = False
 
-            Dim t2 As TimeSpan = timer.Elapsed
+            Dim elapsed As TimeSpan = timer.Elapsed
             ' Minutes and Seconds are components, not totals: a 75.3 second run shows 1 minute, 15
             ' seconds and 300 milliseconds.
-            Dim b2 As String = String.Format(ResourceStrings.GetString(1172286041), t2.Minutes, t2.Seconds, t2.Milliseconds.ToString(ResourceStrings.GetString(1172286136)))
-            MsgBox(ResourceStrings.GetString(1172286130) & b2 & ResourceStrings.GetString(1172286187))
+            Dim elapsedText As String = String.Format(ResourceStrings.GetString(1172286041), elapsed.Minutes, elapsed.Seconds, elapsed.Milliseconds.ToString(ResourceStrings.GetString(1172286136)))
+            MsgBox(ResourceStrings.GetString(1172286130) & elapsedText & ResourceStrings.GetString(1172286187))
         Catch ex As Exception
             MsgBox(ex.Message)
             ErrorLogger.LogException(ex)
