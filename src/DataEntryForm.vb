@@ -5,22 +5,22 @@ Partial Public Class DataEntryForm
     Public Sub PasteClipboardCells(sender As Object, e As KeyEventArgs)
         Try
             If e.Control AndAlso e.KeyCode = Keys.V Then
-                Dim i As String = Clipboard.GetText()
-                If Not String.IsNullOrEmpty(i) Then
+                Dim clipboardText As String = Clipboard.GetText()
+                If Not String.IsNullOrEmpty(clipboardText) Then
                     ' Blank clipboard lines are dropped, so pasted values close up instead of
                     ' leaving an empty grid row.
-                    Dim rows As String() = i.Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
+                    Dim rows As String() = clipboardText.Split(New String() {Environment.NewLine}, StringSplitOptions.RemoveEmptyEntries)
                     Dim currentRow As Integer = DataGridView1.CurrentCell.RowIndex
                     Dim currentCol As Integer = DataGridView1.CurrentCell.ColumnIndex
-                    For i2 As Integer = 0 To rows.Length - 1
-                        Dim cells As String() = rows(i2).Split(New Char() {ControlChars.Tab})
+                    For lineIndex As Integer = 0 To rows.Length - 1
+                        Dim cells As String() = rows(lineIndex).Split(New Char() {ControlChars.Tab})
                         ' Lines beyond the last grid row are skipped; no rows are added.
-                        If (currentRow + i2) < DataGridView1.RowCount And currentCol < DataGridView1.ColumnCount Then
+                        If (currentRow + lineIndex) < DataGridView1.RowCount And currentCol < DataGridView1.ColumnCount Then
                             ' Only the first tab-separated field of each line is written, always
                             ' into the current column.
-                            DataGridView1.Rows(currentRow + i2).Cells(currentCol).Value = cells(0)
+                            DataGridView1.Rows(currentRow + lineIndex).Cells(currentCol).Value = cells(0)
                         End If
-                    Next i2
+                    Next lineIndex
                 End If
             End If
         Catch ex As Exception
@@ -31,44 +31,44 @@ Partial Public Class DataEntryForm
     End Sub
 
     Public Sub ExportToExcel()
-        Dim t As OfficeOpenXml.ExcelPackage = Nothing
+        Dim package As OfficeOpenXml.ExcelPackage = Nothing
         Try
             Dim tname As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
             Dim f固定前缀 As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172280973)
-            Dim i As New System.IO.FileInfo(f固定前缀 & ResourceStrings.GetString(1172278234) & TextBox27.Text & Now.ToString(ResourceStrings.GetString(1172278226)) & ResourceStrings.GetString(1172281036))
+            Dim excelFile As New System.IO.FileInfo(f固定前缀 & ResourceStrings.GetString(1172278234) & TextBox27.Text & Now.ToString(ResourceStrings.GetString(1172278226)) & ResourceStrings.GetString(1172281036))
             If Not IO.Directory.Exists(f固定前缀) Then
                 MsgBox(ResourceStrings.GetString(1172281048) & f固定前缀)
                 Exit Sub
             End If
             ' A file with the same name is replaced, not added to.
-            If i.Exists Then i.Delete()
-            t = New OfficeOpenXml.ExcelPackage(i)
-            t.Workbook.Worksheets.Add(ResourceStrings.GetString(1172280609))
-            Dim ss2 = RecordGrid.ExportGridToArray(DataGridView1, True)
+            If excelFile.Exists Then excelFile.Delete()
+            package = New OfficeOpenXml.ExcelPackage(excelFile)
+            package.Workbook.Worksheets.Add(ResourceStrings.GetString(1172280609))
+            Dim gridData = RecordGrid.ExportGridToArray(DataGridView1, True)
             ' The array is zero-based, so UBound + 1 gives its size: a 3 by 5 array fills rows 1
             ' to 3, columns 1 to 5.
-            t.Workbook.Worksheets(1).Cells(1, 1, UBound(ss2, 1) + 1, UBound(ss2, 2) + 1).Value = ss2
-            t.Workbook.Worksheets(1).Cells(1, 10, UBound(ss2, 1) + 1, 10).Style.Numberformat.Format = ResourceStrings.GetString(1172279175)
-            t.Workbook.Worksheets(1).Cells.AutoFitColumns()
-            t.Save()
-            MsgBox(ResourceStrings.GetString(1172280638) & i.FullName)
+            package.Workbook.Worksheets(1).Cells(1, 1, UBound(gridData, 1) + 1, UBound(gridData, 2) + 1).Value = gridData
+            package.Workbook.Worksheets(1).Cells(1, 10, UBound(gridData, 1) + 1, 10).Style.Numberformat.Format = ResourceStrings.GetString(1172279175)
+            package.Workbook.Worksheets(1).Cells.AutoFitColumns()
+            package.Save()
+            MsgBox(ResourceStrings.GetString(1172280638) & excelFile.FullName)
         Catch ex As Exception
             MsgBox(ex.Message)
             ErrorLogger.LogException(ex)
         Finally
-            t?.Dispose()
+            package?.Dispose()
         End Try
     End Sub
 
     Public Sub LoadTableFromDatabase()
         Try
             Dim tname As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
-            Dim sqlF0_db As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172278054)
-            Dim conString As String = sqlF0_db & ResourceStrings.GetString(1172278027) & tname & ResourceStrings.GetString(1172278032)
-            Dim sqlString As String = ResourceStrings.GetString(1172278141) & conString & ResourceStrings.GetString(1172278080)
+            Dim folderPath As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172278054)
+            Dim databasePath As String = folderPath & ResourceStrings.GetString(1172278027) & tname & ResourceStrings.GetString(1172278032)
+            Dim connectionString As String = ResourceStrings.GetString(1172278141) & databasePath & ResourceStrings.GetString(1172278080)
             ' da0 is kept on the form so the save uses the same adapter and select command that
             ' filled the grid.
-            da0 = New SQLiteDataAdapter(ResourceStrings.GetString(1172291003), sqlString)
+            da0 = New SQLiteDataAdapter(ResourceStrings.GetString(1172291003), connectionString)
             ' The builder is never referenced again, but creating it attaches generated insert,
             ' update and delete commands to da0, which 保存数据 relies on when it calls Update.
             Dim builder As New SQLiteCommandBuilder(da0)
@@ -86,17 +86,17 @@ Partial Public Class DataEntryForm
         Dim emptyCount As Integer = 0
         Try
             SuspendLayout()
-            Dim t As DataTable = DataGridView1.DataSource
-            If t IsNot Nothing Then
+            Dim table As DataTable = DataGridView1.DataSource
+            If table IsNot Nothing Then
                 ' Deleted rows are skipped because reading their ItemArray throws. DBNull prints
                 ' as an empty string, so a row of DBNull cells counts as blank.
-                emptyCount = t.AsEnumerable().Where(Function(r) Not (r.RowState = DataRowState.Deleted)).Count(Function(r) r.ItemArray.All(Function(v) v Is Nothing OrElse String.IsNullOrEmpty(v.ToString())))
+                emptyCount = table.AsEnumerable().Where(Function(r) Not (r.RowState = DataRowState.Deleted)).Count(Function(r) r.ItemArray.All(Function(v) v Is Nothing OrElse String.IsNullOrEmpty(v.ToString())))
             End If
             ' Cleanup runs only when there are two or more blank rows, so a single blank row is
             ' left in place.
             If emptyCount >= 2 Then
-                Dim t2 As DataTable = RecordGrid.RemoveEmptyRows(t)
-                DataGridView1.DataSource = t2
+                Dim cleaned As DataTable = RecordGrid.RemoveEmptyRows(table)
+                DataGridView1.DataSource = cleaned
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -120,15 +120,15 @@ Partial Public Class DataEntryForm
             ' DateTimePicker value filled in here takes part in that check.
             RecordGrid.FillEmptyCellsWithDate(DataGridView1, ResourceStrings.GetString(1172280321), DateTimePicker1.Value)
             RecordGrid.FillEmptyCellsWithText(DataGridView1, ResourceStrings.GetString(1172287068), AppHost.MainApp.GetUserListForm().NameTextBox.Text)
-            Dim d As Date = RecordGrid.GetLatestDate
-            If RecordGrid.HasRowsBefore(DataGridView1, d) Then MsgBox(ResourceStrings.GetString(1172283824)) : Exit Sub
+            Dim latestDate As Date = RecordGrid.GetLatestDate
+            If RecordGrid.HasRowsBefore(DataGridView1, latestDate) Then MsgBox(ResourceStrings.GetString(1172283824)) : Exit Sub
             For Each row As DataGridViewRow In DataGridView1.Rows
                 If row.Cells(ResourceStrings.GetString(1172284125)).Value IsNot DBNull.Value Then
                     If row.Cells(ResourceStrings.GetString(1172286680)).Value Is DBNull.Value Or row.Cells(ResourceStrings.GetString(1172283799)).Value Is DBNull.Value Then MsgBox(ResourceStrings.GetString(1172283878)) : Exit Sub
                 End If
             Next
-            Dim t As DataTable = DataGridView1.DataSource
-            For Each row As DataRow In t.Rows
+            Dim table As DataTable = DataGridView1.DataSource
+            For Each row As DataRow In table.Rows
                 ' Reading a deleted row's values throws, so such rows are skipped here; they still
                 ' reach Update as deletes.
                 If row.RowState = DataRowState.Deleted Then Continue For
@@ -138,7 +138,7 @@ Partial Public Class DataEntryForm
                     row(ResourceStrings.GetString(1172280321)) = CDate(row(ResourceStrings.GetString(1172280321))).ToString(ResourceStrings.GetString(1172279175))
                 End If
             Next row
-            da0.Update(t)
+            da0.Update(table)
             Dim dataTable2 As New DataTable
             ' Refilling into a new table makes the grid show what the database now holds, with
             ' every row unchanged rather than added or modified.
@@ -158,17 +158,17 @@ Partial Public Class DataEntryForm
     Private Sub 补充新行(sender As Object, e As EventArgs)
         Try
             Dim tname As String = AppHost.MainApp.GetUserListForm().UserListBox.SelectedItem.ToString
-            Dim sqlF0_db As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172278054)
-            Dim conString As String = sqlF0_db & ResourceStrings.GetString(1172278027) & tname & ResourceStrings.GetString(1172278032)
-            Dim sqlString As String = ResourceStrings.GetString(1172278141) & conString & ResourceStrings.GetString(1172278080)
-            da0 = New SQLiteDataAdapter(ResourceStrings.GetString(1172291003), sqlString)
+            Dim folderPath As String = ResourceStrings.GetString(1172278060) & tname & ResourceStrings.GetString(1172278054)
+            Dim databasePath As String = folderPath & ResourceStrings.GetString(1172278027) & tname & ResourceStrings.GetString(1172278032)
+            Dim connectionString As String = ResourceStrings.GetString(1172278141) & databasePath & ResourceStrings.GetString(1172278080)
+            da0 = New SQLiteDataAdapter(ResourceStrings.GetString(1172291003), connectionString)
             Dim builder As New SQLiteCommandBuilder(da0)
             Dim dataTable As New DataTable
             ' Reloading discards unsaved grid edits. Then 5000 blank rows are appended, so 120
             ' stored rows become 5120 grid rows.
             da0.Fill(dataTable)
-            Dim c As Integer = dataTable.Rows.Count
-            For i As Integer = c To c + 5000 - 1
+            Dim existingCount As Integer = dataTable.Rows.Count
+            For i As Integer = existingCount To existingCount + 5000 - 1
                 Dim newrow As DataRow = dataTable.NewRow
                 dataTable.Rows.Add(newrow)
             Next
