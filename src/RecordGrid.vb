@@ -47,14 +47,14 @@ Module RecordGrid
     ''' 将指定列的空值设置为指定值
     ''' </summary>
     Public Sub FillEmptyCellsWithDate(dataGridView1 As DataGridView, 列名 As String, 值 As DateTime)
-        Dim ls As New List(Of DataGridViewRow)
+        Dim rows As New List(Of DataGridViewRow)
         ' The new-row placeholder is skipped, so it is not filled and turned into a real row.
         For Each item As DataGridViewRow In dataGridView1.Rows
             If item.IsNewRow = False Then
-                ls.Add(item)
+                rows.Add(item)
             End If
         Next
-        For Each item As DataGridViewRow In ls
+        For Each item As DataGridViewRow In rows
             ' Only DBNull cells are filled. Cells holding Nothing, as in an unbound grid, are left
             ' as they are.
             If IsDBNull(item.Cells(列名).Value) Then
@@ -67,13 +67,13 @@ Module RecordGrid
     ''' 将指定列的空值设置为指定值
     ''' </summary>
     Public Sub FillEmptyCellsWithText(dataGridView1 As DataGridView, 列名 As String, 值 As String)
-        Dim ls As New List(Of DataGridViewRow)
+        Dim rows As New List(Of DataGridViewRow)
         For Each item As DataGridViewRow In dataGridView1.Rows
             If item.IsNewRow = False Then
-                ls.Add(item)
+                rows.Add(item)
             End If
         Next
-        For Each item As DataGridViewRow In ls
+        For Each item As DataGridViewRow In rows
             If IsDBNull(item.Cells(列名).Value) Then
                 item.Cells(列名).Value = 值
             End If
@@ -92,40 +92,40 @@ Module RecordGrid
         ' Date Format makes the provider read and write dates as yyyy-MM-dd text, and that text
         ' sorts in date order, so max() returns the latest date.
         Dim 连接字符串 As String = "Data Source=" & 数据库文件 & ";Date Format=yyyy-MM-dd;"
-        Dim oldest As DateTime
+        Dim latest As DateTime
         Using connection As New System.Data.SQLite.SQLiteConnection(连接字符串)
             connection.Open()
             Using command As New System.Data.SQLite.SQLiteCommand("select max(最后日期) from 每日库存 limit 0,1", connection)
                 Dim obj As Object = command.ExecuteScalar
                 If obj IsNot Nothing AndAlso IsDBNull(obj) = False Then
-                    oldest = CDate(obj)
+                    latest = CDate(obj)
                 Else
                     ' An empty table or an all-null column gives DateTime.MinValue, so callers can
                     ' compare without a null check.
-                    oldest = DateTime.MinValue
+                    latest = DateTime.MinValue
                 End If
             End Using
         End Using
-        Return oldest
+        Return latest
     End Function
 
     ''' <summary>
     ''' 判断DataGridView中，是否存在最后日期小于指定日期的记录
     ''' </summary>
     Public Function HasRowsBefore(dataGridView1 As DataGridView, ByVal 指定日期 As Date) As Boolean
-        Dim tn As Boolean = False
+        Dim found As Boolean = False
         For Each dr As DataGridViewRow In dataGridView1.Rows
             ' The new row and empty date cells are skipped. CDate parses strings with the current
             ' culture.
             If dr.IsNewRow = False AndAlso IsDBNull(dr.Cells(每日库存列名.最后日期).Value) = False AndAlso dr.Cells(每日库存列名.最后日期).Value IsNot Nothing Then
-                Dim ds As DateTime = CDate(dr.Cells(每日库存列名.最后日期).Value)
-                If ds < 指定日期 Then
-                    tn = True
+                Dim rowDate As DateTime = CDate(dr.Cells(每日库存列名.最后日期).Value)
+                If rowDate < 指定日期 Then
+                    found = True
                     Exit For
                 End If
             End If
         Next
-        Return tn
+        Return found
     End Function
 
     ''' <summary>
@@ -138,7 +138,7 @@ Module RecordGrid
         Dim 连接字符串 As String = "Data Source=" & 数据库文件 & ";Date Format=yyyy-MM-dd;"
         Using connection As New System.Data.SQLite.SQLiteConnection(连接字符串)
             connection.Open()
-            Using mtn As System.Data.SQLite.SQLiteTransaction = connection.BeginTransaction
+            Using transaction As System.Data.SQLite.SQLiteTransaction = connection.BeginTransaction
                 Try
                     Dim adapter As New System.Data.SQLite.SQLiteDataAdapter("select * from 每日库存", connection)
                     Dim builder As New System.Data.SQLite.SQLiteCommandBuilder(adapter)
@@ -230,10 +230,10 @@ Module RecordGrid
                     ' The command builder generates the UPDATE statements from the select. Only
                     ' the two recalculated columns were changed.
                     adapter.Update(table)
-                    mtn.Commit()
+                    transaction.Commit()
                 Catch ex As Exception
-                    If mtn IsNot Nothing Then
-                        mtn.Rollback()
+                    If transaction IsNot Nothing Then
+                        transaction.Rollback()
                     End If
                     Throw ex
                 Finally
@@ -253,16 +253,16 @@ Module RecordGrid
         Dim 连接字符串 As String = "Data Source=" & 数据库文件 & ";Date Format=yyyy-MM-dd;"
         Using connection As New System.Data.SQLite.SQLiteConnection(连接字符串)
             connection.Open()
-            Using mtn As System.Data.SQLite.SQLiteTransaction = connection.BeginTransaction
+            Using transaction As System.Data.SQLite.SQLiteTransaction = connection.BeginTransaction
                 Try
                     ' This clears every row in the daily table. Doing it on an empty table is
                     ' harmless.
                     Dim command As New System.Data.SQLite.SQLiteCommand("delete from 每日库存", connection)
                     command.ExecuteNonQuery()
-                    mtn.Commit()
+                    transaction.Commit()
                 Catch ex As Exception
-                    If mtn IsNot Nothing Then
-                        mtn.Rollback()
+                    If transaction IsNot Nothing Then
+                        transaction.Rollback()
                     End If
                     Throw ex
                 Finally
@@ -276,27 +276,27 @@ Module RecordGrid
     ''' 将DataTable中，各列都为空的行删除
     ''' </summary>
     Public Function RemoveEmptyRows(table As DataTable) As DataTable
-        Dim ls As New List(Of DataRow)
+        Dim emptyRows As New List(Of DataRow)
         For Each dr As DataRow In table.Rows
             ' Reading values of a Deleted row throws, so those rows are skipped.
             If dr.RowState <> DataRowState.Deleted Then
-                Dim us As Boolean = True
+                Dim isEmpty As Boolean = True
                 For Each dc As DataColumn In table.Columns
                     ' A row counts as empty when every value is DBNull or its text is empty.
                     If IsDBNull(dr(dc)) = False AndAlso String.IsNullOrEmpty(dr(dc).ToString) = False Then
-                        us = False
+                        isEmpty = False
                         Exit For
                     End If
                 Next
-                If us Then
-                    ls.Add(dr)
+                If isEmpty Then
+                    emptyRows.Add(dr)
                 End If
             End If
         Next
         ' Rows are removed only after the scan, because removing them while enumerating Rows would
         ' break the loop. Remove drops them outright rather than marking them Deleted, so an
         ' adapter sends no DELETE for them.
-        For Each dr In ls
+        For Each dr In emptyRows
             table.Rows.Remove(dr)
         Next
         ' The same table is changed in place and returned.
